@@ -1,0 +1,5 @@
+Partial Public Class FormMain
+    Inherits Form
+
+    'PictureBoxes
+End Class

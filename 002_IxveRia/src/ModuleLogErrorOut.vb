@@ -1,0 +1,62 @@
+Imports System.IO                                                       ' StreamReader, StreamWriter
+Imports System.Globalization
+
+Module ModuleLogErrorOut
+    Private LogErrorOutPathName As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+    Private LogErrorOutFileName As String = ""
+    Private HeaderOutFlag As Boolean = False
+    ''' <summary>
+    ''' Public, unlike the private field of the same name in ModuleLogOut, and fixed when the module
+    ''' first loads.
+    ''' </summary>
+    Public DayOfWeek As String = (Now().ToString("ddd", CultureInfo.CreateSpecificCulture("en-US")))
+
+    Public Sub LogErrorOut(ByVal CallModule As String, ByVal LogErrorOutData As String)                         ' コールモジュール名称, ログデータ
+
+        Dim ThisMethod As String = System.Reflection.MethodBase.GetCurrentMethod.Name
+        '===============================================================================
+        '       エラーログ出力処理
+        '===============================================================================
+        '--------------------------------------------------
+        '   エラーログ 初回
+        '--------------------------------------------------
+        If LogErrorOutFileName = "" Then
+            LogErrorOutPathName = LogErrorOutPathName
+            ' ThisMethod here is always "LogErrorOut". The name is fixed by the first call, so one
+            ' run writes to one file.
+            LogErrorOutFileName = DialogTitlePrefix & ProgramTitle & " " & ThisMethod & " " & ComputerName & " " & UserName & " " & Format(Now(), "yyyy_MM_dd") & " " & DayOfWeek & " " & Format(Now(), "HH_mm_ss") & ".txt"
+        End If
+
+        Try
+            Dim HI As New StreamWriter(LogErrorOutPathName & "\" & LogErrorOutFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
+
+            '--------------------------------------------------
+            '   初回ヘルダー書き込み
+            '--------------------------------------------------
+            If HeaderOutFlag = False Then
+                ' The DialogTitle header is written only once per run, ahead of the first entry.
+                HeaderOutFlag = True
+                HI.Write(DialogTitle & vbCrLf)
+                HI.Write(vbCrLf)
+            End If
+
+            '--------------------------------------------------
+            '   log 書き込み　------ で始まるときは無加工で書き込み
+            '--------------------------------------------------
+            If Left(LogErrorOutData, 6) = "------" Then
+                HI.Write(LogErrorOutData & vbCrLf)
+            Else
+                HI.Write(Format(Now(), "yyyy/MM/dd") & "  " & (DateTime.Now.ToString("HH:mm:ss.fff")) & "  " & LogErrorOutData & vbCrLf)
+            End If
+            HI.Close()
+            '--------------------------------------------------
+            '   エラー処理
+            '--------------------------------------------------
+        Catch ex As Exception
+            ' The failure text is passed back to LogErrorOut, and the process then ends with End.
+            DialogMessage = " ■ ModuleNmae = " & ThisMethod & " LineNoumber = 59" & vbCrLf & ex.Message
+            LogErrorOut(ThisMethod, DialogMessage)
+            End
+        End Try
+    End Sub
+End Module
