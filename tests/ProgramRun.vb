@@ -1,0 +1,131 @@
+Imports System.Diagnostics
+Imports System.Reflection
+
+''' <summary>
+''' Runs one built program as its own process, the way it runs here: from a copy of its output
+''' folder, under Mono with MONO_IOMAP=all, a backslash argv[0] (".\Name.exe"), a HOME of its own
+''' (Mono keeps user.config there) and stubs/ first on PATH. Its windows and dialogs are found and
+''' pressed with xdotool on the test's X display.
+''' </summary>
+Public Class ProgramRun
+    Implements IDisposable
+
+    ''' <summary>The repository's root, four levels above tests/bin/Configuration/net48.</summary>
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Public Shared ReadOnly Configuration As String = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory).Parent.Name
+
+    Public ReadOnly Work As String
+    Public ReadOnly Folder As String
+    Public ReadOnly Home As String
+    Public ReadOnly ExeName As String
+    Public Process As Process
+    Public Output As New Text.StringBuilder
+
+    ''' <summary>Copies the program's output folder, e.g. ("003_AsRcSummary", "AsRcSummary").</summary>
+    Public Sub New(part As String, name As String)
+        Work = Path.Combine(Path.GetTempPath(), "ixtest-" & Guid.NewGuid().ToString("N"))
+        Folder = Path.Combine(Work, name)
+        Home = Path.Combine(Work, "home")
+        ExeName = name & ".exe"
+        Directory.CreateDirectory(Home)
+        Copy(Path.Combine(Root, part, "src", "bin", Configuration, "net48"), Folder)
+    End Sub
+
+    Public Shared Sub Copy(source As String, target As String)
+        Directory.CreateDirectory(target)
+        For Each f In Directory.GetFiles(source)
+            File.Copy(f, Path.Combine(target, Path.GetFileName(f)), True)
+        Next
+        For Each d In Directory.GetDirectories(source)
+            Copy(d, Path.Combine(target, Path.GetFileName(d)))
+        Next
+    End Sub
+
+    ''' <summary>A path of this machine written the Windows way: /tmp/a/b becomes \\tmp\a\b.</summary>
+    Public Shared Function WinPath(unixPath As String) As String
+        Return "\" & unixPath.Replace("/", "\")
+    End Function
+
+    Public Sub Start(ParamArray args As String())
+        Dim info As New ProcessStartInfo("mono") With {
+            .Arguments = String.Join(" ", {"'.\" & ExeName & "'"}.Concat(args.Select(Function(a) "'" & a & "'"))),
+            .WorkingDirectory = Folder,
+            .UseShellExecute = False,
+            .RedirectStandardOutput = True,
+            .RedirectStandardError = True}
+        info.EnvironmentVariables("MONO_IOMAP") = "all"
+        info.EnvironmentVariables("HOME") = Home
+        info.EnvironmentVariables("PATH") = Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH")
+        Process = New Process With {.StartInfo = info}
+        AddHandler Process.OutputDataReceived, AddressOf Received
+        AddHandler Process.ErrorDataReceived, AddressOf Received
+        Process.Start()
+        Process.BeginOutputReadLine()
+        Process.BeginErrorReadLine()
+    End Sub
+
+    Private Sub Received(sender As Object, e As DataReceivedEventArgs)
+        SyncLock Output
+            Output.AppendLine(e.Data)
+        End SyncLock
+    End Sub
+
+    ''' <summary>True when the program ended by itself within the time.</summary>
+    Public Function WaitExit(Optional seconds As Integer = 60) As Boolean
+        Return Process.WaitForExit(seconds * 1000)
+    End Function
+
+    Public Shared Function Xdotool(args As String) As String
+        Dim info As New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        Using p = Diagnostics.Process.Start(info)
+            Dim text = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return text.Trim()
+        End Using
+    End Function
+
+    ''' <summary>Waits for a visible window whose name matches the pattern; "" when none came.</summary>
+    Public Function WaitWindow(namePattern As String, Optional seconds As Integer = 30) As String
+        Dim until = Now.AddSeconds(seconds)
+        Do
+            Dim found = Xdotool("search --onlyvisible --name '" & namePattern & "'")
+            If found <> "" Then Return found.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Last()
+            If Process IsNot Nothing AndAlso Process.HasExited Then Return ""
+            Threading.Thread.Sleep(300)
+        Loop While Now < until
+        Return ""
+    End Function
+
+    ''' <summary>Clicks the button (or other control window) whose text is exactly the given one.</summary>
+    Public Function Press(buttonText As String, Optional seconds As Integer = 30) As Boolean
+        Dim id = WaitWindow("^" & buttonText & "$", seconds)
+        If id = "" Then Return False
+        Threading.Thread.Sleep(500)
+        Xdotool("mousemove --window " & id & " 5 5 click 1")
+        Return True
+    End Function
+
+    ''' <summary>The settings that the program saved in its user.config, by name.</summary>
+    Public Function SavedSettings() As Dictionary(Of String, String)
+        Dim result As New Dictionary(Of String, String)
+        For Each config In Directory.GetFiles(Home, "user.config", SearchOption.AllDirectories)
+            For Each setting In XDocument.Load(config).Descendants("setting")
+                result(setting.@name) = setting.<value>.Value.Trim()
+            Next
+        Next
+        Return result
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Process IsNot Nothing AndAlso Not Process.HasExited Then Process.Kill()
+        Try
+            Directory.Delete(Work, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+    ''' <summary>Raises a control's event as a user would, through its protected On... method.</summary>
+    Public Shared Sub Raise(control As Object, eventMethod As String)
+        control.GetType().GetMethod(eventMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty})
+    End Sub
+End Class
