@@ -105,6 +105,43 @@ Public Class ProgramRun
         Return True
     End Function
 
+    ''' <summary>
+    ''' The screen point inside a control of the program's window, from the same form's designer
+    ''' layout at the window's present size: the control's centre, or the given offset from its top left corner.
+    ''' </summary>
+    Public Shared Function PointOf(window As String, layout As Form, controlName As String, Optional dx As Integer = -1, Optional dy As Integer = -1) As Point
+        Dim size = Xdotool("getwindowgeometry " & window).Split({"Geometry: "}, StringSplitOptions.None)(1).Split("x"c)
+        layout.MinimumSize = Drawing.Size.Empty
+        layout.MaximumSize = Drawing.Size.Empty
+        layout.ClientSize = New Size(CInt(size(0)), CInt(size(1)))
+        Dim control = layout.Controls.Find(controlName, True)(0)
+        Dim p = Corner(window)
+        p.Offset(If(dx < 0, control.Width \ 2, dx), If(dy < 0, control.Height \ 2, dy))
+        Do While control IsNot layout
+            p.Offset(control.Left, control.Top)
+            control = control.Parent
+        Loop
+        Return p
+    End Function
+
+    ''' <summary>The screen point of a window's top left corner, moved by (dx, dy).</summary>
+    Public Shared Function Corner(window As String, Optional dx As Integer = 0, Optional dy As Integer = 0) As Point
+        Dim position = Xdotool("getwindowgeometry " & window).Split({"Position: "}, StringSplitOptions.None)(1).Split(" "c)(0).Split(","c)
+        Return New Point(CInt(position(0)) + dx, CInt(position(1)) + dy)
+    End Function
+
+    Public Shared Sub ClickAt(p As Point)
+        Xdotool("mousemove " & p.X & " " & p.Y & " click 1")
+        Threading.Thread.Sleep(700)
+    End Sub
+
+    Public Shared Function PixelAt(p As Point) As Color
+        Using bmp As New Bitmap(1, 1), g = Graphics.FromImage(bmp)
+            g.CopyFromScreen(p, Point.Empty, New Size(1, 1))
+            Return Color.FromArgb(bmp.GetPixel(0, 0).ToArgb())
+        End Using
+    End Function
+
     ''' <summary>The settings that the program saved in its user.config, by name.</summary>
     Public Function SavedSettings() As Dictionary(Of String, String)
         Dim result As New Dictionary(Of String, String)
@@ -115,6 +152,16 @@ Public Class ProgramRun
         Next
         Return result
     End Function
+
+    ''' <summary>Changes values in the user.config that the program saved before.</summary>
+    Public Sub EditSettings(values As Dictionary(Of String, String))
+        Dim config = Directory.GetFiles(Home, "user.config", SearchOption.AllDirectories).Single()
+        Dim document = XDocument.Load(config)
+        For Each setting In document.Descendants("setting")
+            If values.ContainsKey(setting.@name) Then setting.<value>.Single().Value = values(setting.@name)
+        Next
+        document.Save(config)
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Process IsNot Nothing AndAlso Not Process.HasExited Then Process.Kill()

@@ -954,7 +954,7 @@ Partial Public Class FormMain
         For J = 0 To 7
             '
             'Set ImageFileName
-            Dim ImageSuffix As String = Strings.Right("0" & Trim(Str(J)), 2)
+            Dim ImageSuffix As String = Trim(Str(J))
             ' Passes this method's own name as the caller, not the CallModule it received.
             Call ImageDrawing(ModuleName, ImageSuffix)
         Next

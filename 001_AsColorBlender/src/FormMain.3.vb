@@ -503,13 +503,13 @@ Partial Public Class FormMain
         If File.Exists(ImagePathName & "\" & ImageFileName) Then
             ButtonSampleOnArray(ButtonNumber).Text = ""
             ButtonSampleOnArray(ButtonNumber).BackgroundImageLayout = ImageLayout.Zoom
-            ' Image.FromFile keeps the file open for as long as the Image lives. On and Off
-            ' each load their own copy.
-            ButtonSampleOnArray(ButtonNumber).BackgroundImage = Image.FromFile(ImagePathName & "\" & ImageFileName)
+            ' The image is read from a file stream, which keeps the file open for as long as
+            ' the Image lives, as Image.FromFile would. On and Off each load their own copy.
+            ButtonSampleOnArray(ButtonNumber).BackgroundImage = Image.FromStream(File.OpenRead(ImagePathName & "\" & ImageFileName))
 
             ButtonSampleOffArray(ButtonNumber).Text = ""
             ButtonSampleOffArray(ButtonNumber).BackgroundImageLayout = ImageLayout.Zoom
-            ButtonSampleOffArray(ButtonNumber).BackgroundImage = Image.FromFile(ImagePathName & "\" & ImageFileName)
+            ButtonSampleOffArray(ButtonNumber).BackgroundImage = Image.FromStream(File.OpenRead(ImagePathName & "\" & ImageFileName))
         Else
             ' In this branch ButtonFile is empty, so when ButtonText is blank the fallback
             ' caption is empty too.
