@@ -178,7 +178,7 @@ Public Class AsColorBlenderTests
         Dim setting = Run.WaitWindow("Setting 0.60")
         Threading.Thread.Sleep(1500)
         Assert.Equal("", ProgramRun.Xdotool("search --onlyvisible --name 'Ver 0.27 $'"))
-        Using settingLayout As New AsColorBlender.FormSettingEasy
+        Using settingLayout As New AsColorBlender.FormSetting
             ' Grid rows are 15 pixels apart: the category, ButtonFile0 to 7, ButtonText0, ButtonText1.
             Dim grid = ProgramRun.PointOf(setting, settingLayout, "PropertyGrid", settingLayout.Controls("PropertyGrid").Width * 3 \ 4, 37)
             Dim edit = Sub(index As Integer, text As String)

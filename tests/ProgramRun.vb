@@ -27,7 +27,7 @@ Public Class ProgramRun
         Folder = Path.Combine(Work, name)
         Home = Path.Combine(Work, "home")
         ExeName = name & ".exe"
-        Directory.CreateDirectory(Home)
+        Directory.CreateDirectory(Path.Combine(Home, "Desktop"))
         Copy(Path.Combine(Root, part, "src", "bin", Configuration, "net48"), Folder)
     End Sub
 

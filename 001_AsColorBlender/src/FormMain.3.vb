@@ -624,10 +624,10 @@ Partial Public Class FormMain
         Dim ThisMethodName As String = Reflection.MethodBase.GetCurrentMethod.Name
         Dim ThisSubName As String = ThisFormName & "." & ThisMethodName
 
-        ' Hide keeps this form instance alive. Show opens FormSettingEasy without blocking, so
+        ' Hide keeps this form instance alive. Show opens FormSetting without blocking, so
         ' this handler returns at once.
         Me.Hide()
-        FormSettingEasy.Show()
+        FormSetting.Show()
 
     End Sub
 

@@ -1,7 +1,7 @@
 Imports System.Configuration
 Imports System.IO
 Imports System.Reflection
-Public Class FormSettingEasy
+Public Class FormSetting
     ' --------------------------------------------------------------------
     '  フォーム処理
     ' --------------------------------------------------------------------

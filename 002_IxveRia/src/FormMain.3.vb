@@ -193,10 +193,15 @@ Partial Public Class FormMain
         '   --- ---------------------------------------------------------------------------
         '   Excelがインストールされているか???
         '   ---------------------------------------------------------------------------
-        If Type.GetTypeFromProgID("Excel.Application") IsNot Nothing Then
-            ' The flag is only ever set here, never cleared.
-            ExcelInstallFlag = True
-        End If
+        ' Mono has no COM registry and throws NotImplementedException for any ProgID; there Excel
+        ' counts as not installed.
+        Try
+            If Type.GetTypeFromProgID("Excel.Application") IsNot Nothing Then
+                ' The flag is only ever set here, never cleared.
+                ExcelInstallFlag = True
+            End If
+        Catch ex As NotImplementedException
+        End Try
         '   --- ------------------------------------------------------------
         '   
         CheckBoxAutoHeight.Checked = My.Settings.Item("AutoHeightFlag")

@@ -3,10 +3,6 @@ Partial Public Class FormMain
 
     '
     '
-    Private Const FormMainHeightMax As Int32 = 358
-    Private Const FormMainWidthMax As Int32 = 2560
-    Private Const FormMainWidthMin As Int32 = 772
-    '
     '   Event-Handles
     '
     Private Sub FormMain_Resize(sender As System.Object, e As System.EventArgs) Handles Me.Resize
