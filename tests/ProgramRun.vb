@@ -20,6 +20,8 @@ Public Class ProgramRun
     Public ReadOnly ExeName As String
     Public Process As Process
     Public Output As New Text.StringBuilder
+    ''' <summary>Variables set for the program on top of the test's own.</summary>
+    Public ReadOnly Variables As New Dictionary(Of String, String)
 
     ''' <summary>Copies the program's output folder, e.g. ("003_AsRcSummary", "AsRcSummary").</summary>
     Public Sub New(part As String, name As String)
@@ -56,6 +58,9 @@ Public Class ProgramRun
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         info.EnvironmentVariables("HOME") = Home
         info.EnvironmentVariables("PATH") = Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH")
+        For Each variable In Variables
+            info.EnvironmentVariables(variable.Key) = variable.Value
+        Next
         Process = New Process With {.StartInfo = info}
         AddHandler Process.OutputDataReceived, AddressOf Received
         AddHandler Process.ErrorDataReceived, AddressOf Received
@@ -165,6 +170,13 @@ Public Class ProgramRun
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Process IsNot Nothing AndAlso Not Process.HasExited Then Process.Kill()
+        ' Programs that this one started from its folder go too.
+        For Each proc In Directory.GetDirectories("/proc").Where(Function(d) IsNumeric(Path.GetFileName(d)))
+            Try
+                If File.ReadAllText(Path.Combine(proc, "cmdline")).Contains(Folder) Then Diagnostics.Process.GetProcessById(CInt(Path.GetFileName(proc))).Kill()
+            Catch ex As Exception
+            End Try
+        Next
         Try
             Directory.Delete(Work, True)
         Catch ex As IOException
