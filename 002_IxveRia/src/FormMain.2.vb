@@ -465,7 +465,9 @@ Partial Public Class FormMain
         ElseIf System.IO.File.Exists(BatPathName + "\" + BatFileName + ".lnk") = True Then
             System.Diagnostics.Process.Start(BatPathName + "\" + BatFileName + ".lnk").WaitForExit()
         Else
-            Dim BatProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start(BatPathName + "\" + BatFileName)
+            ' The command processor is started by name on the script, so the script runs whether or
+            ' not the system opens .bat files itself.
+            Dim BatProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start("cmd.exe", "/c """ + BatPathName + "\" + BatFileName + """")
             ' Lets the form repaint before WaitForExit blocks the UI thread until the script
             ' window closes.
             Application.DoEvents()
@@ -635,11 +637,12 @@ Partial Public Class FormMain
 
             While sr.Peek() > -1
                 sLine = sr.ReadLine()
-                ' The summary's total line starts with 26 spaces and "Total". The eight characters
-                ' from column 32 become LastCopyTime, which the titles show on the next run. Only
-                ' the first such line is used.
+                ' The summary's total line starts with 26 spaces, "Total" and two more spaces. The
+                ' time in the eleven characters from column 34, such as 1'21.00" or 9.75", becomes
+                ' LastCopyTime, which the titles show on the next run. Only the first such line is
+                ' used.
                 If Microsoft.VisualBasic.Left(sLine, 31) = Space(26) & "Total" Then
-                    My.Settings("LastCopyTime" & Bank) = Trim(Mid(sLine, 32, 8))
+                    My.Settings("LastCopyTime" & Bank) = Trim(Mid(sLine, 34, 11))
                     Exit While
                 End If
             End While
