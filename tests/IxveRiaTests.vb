@@ -3,16 +3,16 @@
 ''' then filled in (banks, rows, folders of its own); its buttons are pressed by their text or where
 ''' the form's designer layout puts them, and the results read off the screen and user.config.
 ''' </summary>
-Public Class IxveRiaTests
+Public MustInherit Class IxveRiaProgram
     Implements IDisposable
 
-    Private ReadOnly Run As New ProgramRun("002_IxveRia", "IxveRia")
-    Private ReadOnly Layout As New IxveRia.FormMain
-    Private ReadOnly Settings As New Dictionary(Of String, String)
-    Private Window As String
+    Protected ReadOnly Run As New ProgramRun("002_IxveRia", "IxveRia")
+    Protected ReadOnly Layout As New IxveRia.FormMain
+    Protected ReadOnly Settings As New Dictionary(Of String, String)
+    Protected Window As String
 
-    Private Shared ReadOnly Yellow As Color = Color.FromArgb(255, 255, 0)
-    Private Shared ReadOnly Lime As Color = Color.FromArgb(0, 255, 0)
+    Protected Shared ReadOnly Yellow As Color = Color.FromArgb(255, 255, 0)
+    Protected Shared ReadOnly Lime As Color = Color.FromArgb(0, 255, 0)
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Layout.Dispose()
@@ -20,12 +20,12 @@ Public Class IxveRiaTests
     End Sub
 
     ''' <summary>A folder of the test's own, made, and written the Windows way for a setting.</summary>
-    Private Function Folder(name As String) As String
+    Protected Function Folder(name As String) As String
         Directory.CreateDirectory(Path.Combine(Run.Work, name))
         Return ProgramRun.WinPath(Path.Combine(Run.Work, name))
     End Function
 
-    Private Sub Row(bank As Integer, number As Integer, name As String, command As String, source As String, destination As String)
+    Protected Sub Row(bank As Integer, number As Integer, name As String, command As String, source As String, destination As String)
         Settings("DataName" & bank & number) = name
         Settings("DataCommand" & bank & number) = command
         Settings("DataSource" & bank & number) = source
@@ -33,7 +33,10 @@ Public Class IxveRiaTests
     End Sub
 
     ''' <summary>A first start saves every setting; the test's values are then written in.</summary>
-    Private Sub Prepare()
+    Protected Sub Prepare()
+        For Each leftover In Directory.GetFiles(Run.Folder, "*", SearchOption.AllDirectories).Where(Function(f) f.Contains("/IxveRia_"))
+            File.Delete(leftover)
+        Next
         Run.Start()
         Assert.True(Run.Press("OK"), "no bank dialog")
         Assert.NotEqual("", Run.WaitWindow("Ver 2.70 $"))
@@ -42,33 +45,38 @@ Public Class IxveRiaTests
         Run.EditSettings(Settings)
     End Sub
 
-    Private Sub StartMain(ParamArray args As String())
+    Protected Sub StartMain(ParamArray args As String())
         Run.Start(args)
         Window = Run.WaitWindow("Ver 2.70 $")
         Assert.NotEqual("", Window)
         Threading.Thread.Sleep(1500)
     End Sub
 
-    Private Sub CloseMain()
+    Protected Sub CloseMain()
         Assert.True(Run.Press("Close"))
         Assert.True(Run.WaitExit(30))
     End Sub
 
-    Private Function Has(windowName As String) As Boolean
+    Protected Function Has(windowName As String) As Boolean
         Return Shows("^" & windowName & "$")
     End Function
 
-    Private Function Shows(namePattern As String) As Boolean
+    Protected Function Shows(namePattern As String) As Boolean
         Return ProgramRun.Xdotool("search --onlyvisible --name '" & namePattern & "'") <> ""
     End Function
 
-    Private Function Pixel(controlName As String, Optional dx As Integer = 4) As Color
+    Protected Function Pixel(controlName As String, Optional dx As Integer = 4) As Color
         Return ProgramRun.PixelAt(ProgramRun.PointOf(Window, Layout, controlName, dx, 4))
     End Function
 
-    Private Sub Click(controlName As String)
+    Protected Sub Click(controlName As String)
         ProgramRun.ClickAt(ProgramRun.PointOf(Window, Layout, controlName))
     End Sub
+End Class
+
+''' <summary>IxveRia's window, banks, rows, settings screen, guide and start switches.</summary>
+Public Class IxveRiaTests
+    Inherits IxveRiaProgram
 
     <Fact>
     Public Sub WithNoBankTheDialogComesThenTheWindowWithSettingMarked()
@@ -333,5 +341,155 @@ Public Class IxveRiaTests
         Assert.Equal("\\srv" & vbCrLf & "  \share" & vbCrLf & "    \dir",
                      resolution.Invoke(Nothing, {"test", "\\srv\share\dir", "", 0, 2}))
         Assert.Equal("> name", resolution.Invoke(Nothing, {"test", "name", "> ", 2, 2}))
+    End Sub
+End Class
+
+''' <summary>
+''' IxveRia's Run: the batch it writes, carried out by the stand-ins of stubs/, the copies, logs,
+''' summary and history it leaves, and the branches of the run.
+''' </summary>
+Public Class IxveRiaRunTests
+    Inherits IxveRiaProgram
+
+    Private Function Source(name As String) As String
+        Dim folderPath = Folder(name)
+        File.WriteAllText(Path.Combine(Run.Work, name, "a.txt"), name)
+        Directory.CreateDirectory(Path.Combine(Run.Work, name, "sub"))
+        File.WriteAllText(Path.Combine(Run.Work, name, "sub", "b.txt"), name)
+        Return folderPath
+    End Function
+
+    Private Shared Function ReadSjis(filePath As String) As String
+        Return File.ReadAllText(filePath, Text.Encoding.GetEncoding("Shift_JIS"))
+    End Function
+
+    Private Function Batch() As String
+        Return ReadSjis(Directory.GetFiles(Path.Combine(Run.Folder, "IxveRia_Bat")).Single())
+    End Function
+
+    Private Sub HoldShiftAndClick(controlName As String)
+        ProgramRun.Xdotool("windowfocus " & Window)
+        Dim p = ProgramRun.PointOf(Window, Layout, controlName)
+        ProgramRun.Xdotool("mousemove " & p.X & " " & p.Y & " sleep 0.3 keydown shift sleep 0.3 click 1 sleep 0.3 keyup shift")
+    End Sub
+
+    Private Function Copied(name As String) As Boolean
+        Return File.Exists(Path.Combine(Run.Work, name, "sub", "b.txt"))
+    End Function
+
+    <Fact>
+    Public Sub AutoRunCopiesBothRowsSummarisesKeepsTheHistoryAndCloses()
+        Settings("BankName0") = "Alpha"
+        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
+        Row(0, 1, "Pics", "xcopy /E /Y", Source("src2"), Folder("dst2"))
+        Settings("DataCheckFlag00") = "True"
+        Settings("DataCheckFlag01") = "True"
+        Prepare()
+        Run.Start("/AutoRun", "/AutoClose")
+        Assert.True(Run.WaitExit(120), "the form counts down and closes")
+        Assert.True(Copied("dst1"))
+        Assert.True(Copied("dst2"))
+        Assert.Contains("timeout 3 > Nul", Batch())
+
+        Dim logs = Directory.GetFiles(Path.Combine(Run.Folder, "IxveRia_RobocopyLog"))
+        Assert.True(2 = logs.Length, String.Join(" | ", logs))
+        Assert.Contains(logs, Function(f) f.EndsWith("Robocopy.log"))
+        Dim summaries = Directory.GetFiles(Path.Combine(Run.Folder, "IxveRia_Summary"))
+        Assert.Equal(2, summaries.Length)
+        For Each summary In summaries
+            Dim text = ReadSjis(summary)
+            Assert.Contains(" 1/2 ", text)
+            Assert.Contains("Robocopy  Docs", text)
+            Assert.Contains("xCopy     Pics", text)
+            Assert.Contains(Space(26) & "Total  ", text)
+        Next
+        Dim history = ReadSjis(Directory.GetFiles(Path.Combine(Run.Folder, "IxveRia_Logging")).Single(Function(f) f.EndsWith(".Log")))
+        Assert.StartsWith(Format(Now, "yyyy/MM/dd"), history)
+        Assert.Contains("    robocopy /MIR /LOG+" & vbCrLf & "        " & Folder("src1"), history)
+        Assert.Contains("    xcopy /E /Y" & vbCrLf & "        " & Folder("src2"), history)
+
+        Dim saved = Run.SavedSettings()
+        Assert.StartsWith(Format(Now, "yyyy/MM/dd"), saved("LastDateTime0"))
+        Assert.EndsWith("""", saved("LastCopyTime0"))
+        Run.Start("/AutoRun", "/AutoClose")
+        Assert.True(Run.WaitExit(120))
+        Assert.Contains("title ● FolderCopy  1/2  LastCopyTime " & saved("LastCopyTime0"), Batch())
+    End Sub
+
+    <Fact>
+    Public Sub TheLogPathJoinsLogAndLogPlusWithAColonAndAnythingElseWithASpace()
+        Settings("BankName0") = "Alpha"
+        Row(0, 0, "Plus", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
+        Row(0, 1, "Log", "robocopy /E /LOG", Source("src2"), Folder("dst2"))
+        Row(0, 2, "Other", "robocopy /E", Source("src3"), Folder("dst3"))
+        For number = 0 To 2
+            Settings("DataCheckFlag0" & number) = "True"
+        Next
+        Prepare()
+        Run.Start("/AutoRun", "/AutoClose")
+        Assert.True(Run.WaitExit(120))
+        Dim logPath = Run.Folder & "/.\IxveRia_RobocopyLog\Robocopy.log"
+        Dim text = Batch()
+        Assert.Contains(" /MIR /LOG+:" & logPath, text)
+        Assert.Contains(" /E /LOG:" & logPath, text)
+        Assert.Contains(" /E " & logPath, text)
+        Assert.True(Copied("dst1"))
+        Assert.True(Copied("dst2"))
+    End Sub
+
+    <Fact>
+    Public Sub ACheckedRowWhoseFolderWentMissingIsReportedTheRestCopiedAndTheBatchPauses()
+        Settings("BankName0") = "Alpha"
+        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
+        Row(0, 1, "Gone", "robocopy /MIR /LOG+", Source("gone"), Folder("dst2"))
+        Settings("DataCheckFlag00") = "True"
+        Settings("DataCheckFlag01") = "True"
+        Prepare()
+        StartMain()
+        Directory.Delete(Path.Combine(Run.Work, "gone"), True)
+        Click("ButtonRun")
+        Assert.NotEqual("", Run.WaitWindow("^Reset$", 90))
+        Threading.Thread.Sleep(1000)
+        Dim text = Batch()
+        Assert.Contains("@echo ◆ Source folder not found.  " & Folder("gone").Replace("\gone", "") & "\gone", text)
+        Assert.EndsWith("pause > nul", text.TrimEnd())
+        Assert.True(Copied("dst1"))
+        Assert.False(Copied("dst2"))
+        Assert.Equal(Yellow, Pixel("ButtonRun"))
+        Assert.True(Shows("^     Today [0-9][0-9]:[0-9][0-9]:[0-9][0-9]$"))
+    End Sub
+
+    <Fact>
+    Public Sub RunWithAKeyHeldShowsTheBatchThenNoEndsAndYesRuns()
+        Settings("BankName0") = "Alpha"
+        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
+        Settings("DataCheckFlag00") = "True"
+        Prepare()
+        StartMain()
+        HoldShiftAndClick("ButtonRun")
+        Assert.True(Run.Press("No"), "run the batch?")
+        Assert.True(Run.WaitExit(30))
+        Assert.Contains("NotePad.EXE: ", Run.Output.ToString())
+        Assert.Contains("@echo off", Run.Output.ToString())
+        Assert.False(Copied("dst1"))
+
+        StartMain()
+        HoldShiftAndClick("ButtonRun")
+        Assert.True(Run.Press("Yes"), "run the batch?")
+        Assert.NotEqual("", Run.WaitWindow("^Reset$", 90))
+        Assert.True(Copied("dst1"))
+    End Sub
+
+    <Fact>
+    Public Sub AnUnsupportedCommandWordIsReportedAndEndsTheProgram()
+        Settings("BankName0") = "Alpha"
+        Row(0, 0, "Odd", "fastcopy /X", Source("src1"), Folder("dst1"))
+        Settings("DataCheckFlag00") = "True"
+        Prepare()
+        StartMain()
+        Click("ButtonRun")
+        Assert.True(Run.Press("OK"), "not supported")
+        Assert.True(Run.WaitExit(30))
+        Assert.False(Copied("dst1"))
     End Sub
 End Class

@@ -54,7 +54,8 @@ Public Class ProgramRun
             .WorkingDirectory = Folder,
             .UseShellExecute = False,
             .RedirectStandardOutput = True,
-            .RedirectStandardError = True}
+            .RedirectStandardError = True,
+            .RedirectStandardInput = True}
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         info.EnvironmentVariables("HOME") = Home
         info.EnvironmentVariables("PATH") = Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH")
@@ -67,6 +68,8 @@ Public Class ProgramRun
         Process.Start()
         Process.BeginOutputReadLine()
         Process.BeginErrorReadLine()
+        ' No key will come: a "pause" in a batch it runs goes on at once.
+        Process.StandardInput.Close()
     End Sub
 
     Private Sub Received(sender As Object, e As DataReceivedEventArgs)

@@ -448,7 +448,8 @@ Partial Public Class FormMain
         If BatViewFlag = True Then
             Dim BatFile As String
             BatFile = BatPathName + "\" + BatFileName
-            Process.Start("notepad.exe", BatFile)
+            ' Quoted, as the name holds spaces, so the whole path reaches Notepad as one argument.
+            Process.Start("notepad.exe", """" + BatFile + """")
 
             DialogMessage = "BAT を実行しますか？"
             DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, DialogTitle)
