@@ -132,10 +132,10 @@ Public Class ProgramRun
         Return p
     End Function
 
-    ''' <summary>The screen point of a window's top left corner, moved by (dx, dy).</summary>
-    Public Shared Function Corner(window As String, Optional dx As Integer = 0, Optional dy As Integer = 0) As Point
+    ''' <summary>The screen point of a window's top left corner.</summary>
+    Public Shared Function Corner(window As String) As Point
         Dim position = Xdotool("getwindowgeometry " & window).Split({"Position: "}, StringSplitOptions.None)(1).Split(" "c)(0).Split(","c)
-        Return New Point(CInt(position(0)) + dx, CInt(position(1)) + dy)
+        Return New Point(CInt(position(0)), CInt(position(1)))
     End Function
 
     Public Shared Sub ClickAt(p As Point)
