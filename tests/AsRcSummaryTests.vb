@@ -40,6 +40,27 @@ Public Class AsRcSummaryTests
     End Sub
 
     <Fact>
+    Public Sub TenJobsGiveTenRowsDurationsRoundToWholeSecondsAndTheNotFoundPathKeepsItsLine()
+        Using run As New ProgramRun("003_AsRcSummary", "AsRcSummary")
+            Dim log As New RobocopyLog
+            log.Job(1, 10, "Job1", "08:00:00.00", "08:01:59.60", notFound:=True)
+            For job = 2 To 10
+                log.Job(job, 10, "Job" & job, "08:1" & (job - 2) & ":00.00", "08:1" & (job - 2) & ":06.66")
+            Next
+            Dim logPath = Path.Combine(run.Work, "in.log")
+            log.Save(logPath)
+            Dim summaryPath = Path.Combine(run.Work, "out.txt")
+            run.Start(ProgramRun.WinPath(logPath), ProgramRun.WinPath(summaryPath))
+            Assert.True(run.WaitExit(), "closes by itself")
+            Dim summary = ReadSummary(summaryPath)
+            Assert.Contains(" 1/10  08:00:00.00  08:01:59.60     2'00.00""  Robocopy  Job1 ", summary)
+            Assert.Contains("10/10  08:18:00.00  08:18:06.66        6.66""  Robocopy  Job10 ", summary)
+            Assert.Contains("Total     3'00.00""", summary)
+            Assert.Contains("ファイル属性を変更しています " & vbCrLf & "D:\Job1\gone.txt" & vbCrLf & "指定されたファイルが見つかりません。", summary)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WaitFillsBothBoxesAndWaitsForRun()
         Using run As New ProgramRun("003_AsRcSummary", "AsRcSummary")
             Dim logPath = TwoJobLog(run.Work)

@@ -7,7 +7,8 @@ Public Class RobocopyLog
     Private ReadOnly Lines As New List(Of String)
 
     Public Sub Job(number As Integer, total As Integer, name As String, startTime As String, endTime As String,
-                   Optional extra As Boolean = False, Optional diskFull As Boolean = False)
+                   Optional extra As Boolean = False, Optional diskFull As Boolean = False,
+                   Optional notFound As Boolean = False)
         Dim stamp = "TimeStamp " & Str(number) & " of" & Str(total)
         Lines.Add(stamp & " Start " & startTime & "  Robocopy  " & name)
         Lines.Add("")
@@ -35,6 +36,10 @@ Public Class RobocopyLog
         If diskFull Then
             Lines.Add("2024/02/08 23:20:19 エラー 112 (0x00000070) コピー先ディレクトリを作成しています D:\" & name & "\x\")
             Lines.Add("ディスクに十分な空き領域がありません。")
+        End If
+        If notFound Then
+            Lines.Add("2024/02/08 23:20:19 エラー 2 (0x00000002) ファイル属性を変更しています D:\" & name & "\gone.txt")
+            Lines.Add("指定されたファイルが見つかりません。")
         End If
         Lines.Add("")
         Lines.Add(New String("-"c, 78))

@@ -76,8 +76,8 @@ Public Class FormMain
         Dim TimeSta As Single, TimeEnd As Single, TimeStay As Single = 0.0!, TimeStayTotal As Single = 0.0!
         Dim MinInt As Integer
         Dim SecLng As Long
-        Dim LogFileData(9) As String
-        Dim FileData(1, 9) As String
+        Dim LogFileData(10) As String
+        Dim FileData(1, 10) As String
         Dim FileDataInt As Integer = 0
         Dim SumData As String = ""
         Dim ErrTotal As String = ""
@@ -85,7 +85,7 @@ Public Class FormMain
         ThisSubName = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
 
         ' Placeholder rows mean a job with no summary block still prints rows of the right width.
-        For i = 0 To 9
+        For i = 0 To 10
             FileData(0, i) = "             -            .         .         .         .         .         ."
             FileData(1, i) = "             -            .         .         .         .         .         ."
         Next
@@ -111,8 +111,8 @@ Public Class FormMain
 
             ' Each Start stamp opens a new job number. The count is taken before Case 0 reads the
             ' same line, so that job's times and counts use the new index. FileData and
-            ' LogFileData only have indexes 0 to 9, and jobs start at 1, so one log holds at most
-            ' nine stamped jobs.
+            ' LogFileData have indexes 0 to 10, and jobs start at 1, so one log holds at most
+            ' ten stamped jobs, as many as an IxveRia bank has rows.
             If Strings.Left(InLineStr, 10) = "TimeStamp " And InStr(InLineStr, " Start ") <> 0 Then
                 FileDataInt = FileDataInt + 1
             End If
@@ -151,7 +151,7 @@ Public Class FormMain
 
                 Case "指定されたファイルが見つかりません。"
                     ErrCount = ErrCount + 1
-                    s1 = Strings.Left(OutputStrBef, InStr(OutputStrBef, "ファイル属性を変更しています ") + 13)
+                    s1 = Strings.Left(OutputStrBef, InStr(OutputStrBef, "ファイル属性を変更しています ") + 14)
                     s2 = Strings.Right(OutputStrBef, Len(OutputStrBef) - Len(s1))
                     ErrLine = ErrLine & s1 & vbCrLf & s2 & vbCrLf & InLineStr & vbCrLf & vbCrLf
 
@@ -195,13 +195,14 @@ Public Class FormMain
                                     TimeStayTotal = TimeStayTotal + TimeStay
 
                                     ' Up to 60 seconds the duration is shown as seconds with two
-                                    ' decimals, and longer as minutes'seconds". SecLng is a Long,
-                                    ' so the seconds are rounded to whole and always print as .00.
+                                    ' decimals, and longer as minutes'seconds". The duration is
+                                    ' rounded to whole seconds before it is split, so the seconds
+                                    ' always print as .00 and 119.6 s shows as 2'00.00".
                                     ' For example, 4283.25 s gives 71 and 23, shown as "
                                     ' 71'23.00"". Both branches are 13 characters wide.
                                     If 60 < TimeStay Then
-                                        MinInt = Int(TimeStay / 60)
-                                        SecLng = TimeStay - MinInt * 60
+                                        MinInt = Int(CLng(TimeStay) / 60)
+                                        SecLng = CLng(TimeStay) - MinInt * 60
                                         ' 71 is the width of the fields before the counts: 7 for
                                         ' the prefix, 11 for the start time, 2 spaces, 11 for the
                                         ' end time, 13 for the duration, 2 spaces and 25 for the
@@ -522,8 +523,8 @@ Public Class FormMain
 
         Loop
         If TimeStayTotal > 60 Then
-            MinInt = Int(TimeStayTotal / 60)
-            SecLng = TimeStayTotal - MinInt * 60
+            MinInt = Int(CLng(TimeStayTotal) / 60)
+            SecLng = CLng(TimeStayTotal) - MinInt * 60
             ' For example, 7325.25 s gives 122 minutes and 5 seconds, shown as " 122'05.00"".
             LogFileData(0) = Space(26) & "Total  " & Strings.Right("     " & Format(MinInt, "####0"), 4) & "'" & Format(SecLng, "00.00") & """"
         Else
