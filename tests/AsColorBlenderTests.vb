@@ -172,7 +172,13 @@ Public Class AsColorBlenderTests
     End Sub
 
     <Fact>
-    Public Sub SettingScreenSavesReturnsDropsUnsavedChangesAndReachesItsHostPrograms()
+    Public Sub SettingScreenSavesReturnsDropsUnsavedChangesRestartsAndReachesItsHostPrograms()
+        ' Before a Save the screen's last button is End, and it ends the program.
+        Start()
+        Click("ButtonSetting")
+        Assert.True(Run.Press("End"))
+        Assert.True(Run.WaitExit(30), "End ends")
+
         Start()
         Click("ButtonSetting")
         Dim setting = Run.WaitWindow("Setting 0.60")
@@ -207,17 +213,30 @@ Public Class AsColorBlenderTests
 
             edit(10, "Dropped")
             Assert.True(Run.Press("Return"))
+            Window = Run.WaitWindow("Ver 0.27 $")
+            Assert.NotEqual("", Window)
+            Dim saved = MoveAndReadSettings(310, 310)
+            Assert.Equal("Saved", saved("ButtonText0"))
+            Assert.NotEqual("Dropped", saved("ButtonText1"))
+
+            ' After a Save, ReStart ends this process and starts the program anew; Close on the new
+            ' main window ends it.
+            Click("ButtonSetting")
+            Threading.Thread.Sleep(1500)
+            edit(10, "Restarted")
+            Assert.True(Run.Press("Save"))
+            Assert.True(Run.Press("ReStart"))
         End Using
+        Assert.True(Run.WaitExit(30), "ReStart ends the old process")
+        ' The new process is found by the HOME it inherits; Mono cannot wait for it, as this
+        ' test did not start it.
+        Assert.Single(Run.Processes())
+        Run.Process = Nothing
         Window = Run.WaitWindow("Ver 0.27 $")
         Assert.NotEqual("", Window)
-        Dim saved = MoveAndReadSettings(310, 310)
-        Assert.Equal("Saved", saved("ButtonText0"))
-        Assert.NotEqual("Dropped", saved("ButtonText1"))
-
-        ' Before a Save the screen's last button is End, and it ends the program.
-        Click("ButtonSetting")
-        Assert.True(Run.Press("End"))
-        Assert.True(Run.WaitExit(30))
+        Threading.Thread.Sleep(1500)
+        Click("ButtonClose")
+        Assert.True(Threading.SpinWait.SpinUntil(Function() Run.Processes().Count = 0, 30000), "Close ends")
     End Sub
 
     <Fact>

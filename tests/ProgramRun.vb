@@ -171,12 +171,31 @@ Public Class ProgramRun
         document.Save(config)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Process IsNot Nothing AndAlso Not Process.HasExited Then Process.Kill()
-        ' Programs that this one started from its folder go too.
+    ''' <summary>
+    ''' The ids of the running processes with this run's HOME: the program, the programs it started
+    ''' and the new process it restarted itself as.
+    ''' </summary>
+    Public Function Processes() As List(Of Integer)
+        Dim found As New List(Of Integer)
         For Each proc In Directory.GetDirectories("/proc").Where(Function(d) IsNumeric(Path.GetFileName(d)))
             Try
-                If File.ReadAllText(Path.Combine(proc, "cmdline")).Contains(Folder) Then Diagnostics.Process.GetProcessById(CInt(Path.GetFileName(proc))).Kill()
+                ' Kernel threads, with an empty command line, have no environment to read.
+                If File.ReadAllText(Path.Combine(proc, "cmdline")) <> "" AndAlso
+                   (vbNullChar & File.ReadAllText(Path.Combine(proc, "environ"))).Contains(vbNullChar & "HOME=" & Home & vbNullChar) Then
+                    found.Add(CInt(Path.GetFileName(proc)))
+                End If
+            Catch ex As Exception
+            End Try
+        Next
+        Return found
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Process IsNot Nothing AndAlso Not Process.HasExited Then Process.Kill()
+        ' Programs that this one started go too.
+        For Each id In Processes()
+            Try
+                Diagnostics.Process.GetProcessById(id).Kill()
             Catch ex As Exception
             End Try
         Next

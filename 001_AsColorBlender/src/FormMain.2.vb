@@ -54,10 +54,11 @@ Partial Public Class FormMain
     End Sub
     ''' <summary>
     ''' End stops the whole program at once, so any work meant to run when the window closes has to
-    ''' come before this line.
+    ''' come before this line. A close from Application.Exit, as Application.Restart makes, does
+    ''' not end here, so the restart can start the new process.
     ''' </summary>
-    Private Sub FormMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        End
+    Private Sub FormMain_Closing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then End
     End Sub
     ''' <summary>
     ''' One shared handler for all 16 X base buttons, wired up in FormMain_Load. The clicked button
