@@ -108,14 +108,15 @@ Public Class IxveRiaTests
 
     <Fact>
     Public Sub ChoosingAnotherBankRefillsItsRowsLastRunAndColours()
+        ' Beta sits in slot 5, past the count of named banks.
         Settings("BankName0") = "Alpha"
         Settings("BackColor0") = "0,0,255"
-        Settings("BankName1") = "Beta"
-        Settings("BackColor1") = "300,0,0"
-        Settings("LastDateTime1") = Format(Now, "yyyy/MM/dd") & " 12:34:56"
+        Settings("BankName5") = "Beta"
+        Settings("BackColor5") = "300,0,0"
+        Settings("LastDateTime5") = Format(Now, "yyyy/MM/dd") & " 12:34:56"
         Settings("BankNameLast") = "Alpha"
         Row(0, 0, "AlphaRow", "robocopy /MIR", Folder("a"), Folder("b"))
-        Row(1, 0, "BetaRow", "robocopy /MIR", Folder("a"), Folder("b"))
+        Row(5, 0, "BetaRow", "robocopy /MIR", Folder("a"), Folder("b"))
         Prepare()
         StartMain()
         Assert.Equal(Color.FromArgb(0, 0, 255), Pixel("TextBoxBankName"))
@@ -384,6 +385,7 @@ Public Class IxveRiaRunTests
         Row(0, 1, "Pics", "xcopy /E /Y", Source("src2"), Folder("dst2"))
         Settings("DataCheckFlag00") = "True"
         Settings("DataCheckFlag01") = "True"
+        Settings("AutoHeightFlag") = "True"
         Prepare()
         Run.Start("/AutoRun", "/AutoClose")
         Assert.True(Run.WaitExit(120), "the form counts down and closes")
@@ -411,6 +413,7 @@ Public Class IxveRiaRunTests
         Dim saved = Run.SavedSettings()
         Assert.StartsWith(Format(Now, "yyyy/MM/dd"), saved("LastDateTime0"))
         Assert.EndsWith("""", saved("LastCopyTime0"))
+        Assert.Equal("True", saved("AutoHeightFlag"))
         Run.Start("/AutoRun", "/AutoClose")
         Assert.True(Run.WaitExit(120))
         Assert.Contains("title ● FolderCopy  1/2  LastCopyTime " & saved("LastCopyTime0"), Batch())

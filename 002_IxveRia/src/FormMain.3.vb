@@ -169,6 +169,8 @@ Partial Public Class FormMain
         Me.Show()
         '   -------------------------------------------------------------------------
         '   
+        ' Set before the automatic Run: an /AutoClose run saves the box into AutoHeightFlag.
+        CheckBoxAutoHeight.Checked = My.Settings.Item("AutoHeightFlag")
         '   --- 自動実行が指定されていたら、ボタンを押したことにする
         If AutoRunFlag Then
             ' PerformClick raises Click only when the button can be selected, so after Show and
@@ -204,7 +206,6 @@ Partial Public Class FormMain
         End Try
         '   --- ------------------------------------------------------------
         '   
-        CheckBoxAutoHeight.Checked = My.Settings.Item("AutoHeightFlag")
 
     End Sub
 

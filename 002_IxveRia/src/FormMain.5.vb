@@ -68,7 +68,7 @@ Partial Public Class FormMain
     Private Sub ComboBoxBankName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxBankName.SelectedIndexChanged
         Dim CallModule As String = ThisFormName & "." & System.Reflection.MethodInfo.GetCurrentMethod.Name
         '
-        For BankCount = 0 To BankMax
+        For BankCount = 0 To BankLimit
             ' Str puts a leading space before a non-negative number, and Trim removes it, so keys
             ' read "BankName3" rather than "BankName 3".
             Bank = Trim(Str(BankCount))
@@ -100,8 +100,8 @@ Partial Public Class FormMain
                 Exit For
             End If
         Next
-        ' This runs even when no bank name matched the combo text, in which case Bank keeps its
-        ' previous value.
+        ' This runs even when no bank name matched the combo text, in which case Bank is left on
+        ' the last slot searched.
         FormMainLoad(CallModule)
         '
     End Sub 'ComboBoxBankName_SelectedIndexChanged
