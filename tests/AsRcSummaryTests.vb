@@ -17,23 +17,26 @@ Public Class AsRcSummaryTests
         Return File.ReadAllText(summaryPath, Text.Encoding.GetEncoding("Shift_JIS"))
     End Function
 
+    ''' <summary>Runs the program on a log from the command line and reads the summary it wrote.</summary>
+    Private Shared Function Summarise(run As ProgramRun, logPath As String, ParamArray switches As String()) As String
+        Dim summaryPath = Path.Combine(run.Work, "out.txt")
+        run.Start(switches.Concat({ProgramRun.WinPath(logPath), ProgramRun.WinPath(summaryPath)}).ToArray())
+        Assert.True(run.WaitExit(), "closes by itself")
+        Return ReadSummary(summaryPath)
+    End Function
+
     <Fact>
     Public Sub CommandLineRunsOnceWritesTheJobTableAndClosesAndExtraKeepsExtraLines()
         Using run As New ProgramRun("003_AsRcSummary", "AsRcSummary")
             Dim logPath = TwoJobLog(run.Work)
-            Dim summaryPath = Path.Combine(run.Work, "out.txt")
-            run.Start(ProgramRun.WinPath(logPath), ProgramRun.WinPath(summaryPath))
-            Assert.True(run.WaitExit(), "closes by itself")
-            Dim summary = ReadSummary(summaryPath)
+            Dim summary = Summarise(run, logPath)
             Assert.Contains(" 1/2   23:20:19.25  23:21:30.50     1'11.00""  Robocopy  Docs", summary)
             Assert.Contains(" 2/2   23:21:31.00  23:21:40.75        9.75""  Robocopy  Pics", summary)
             Assert.Contains("Total     1'21.00""", summary)
             Assert.Contains("エラーが 1件ありました。", summary)
             Assert.DoesNotContain("EXTRA", summary)
 
-            run.Start("/EXTRA", ProgramRun.WinPath(logPath), ProgramRun.WinPath(summaryPath))
-            Assert.True(run.WaitExit(), "closes by itself")
-            summary = ReadSummary(summaryPath)
+            summary = Summarise(run, logPath, "/EXTRA")
             Assert.Contains("Dir                EXTRA  D:\Docs\old\", summary)
             Assert.Contains("    File           EXTRA  old.txt", summary)
         End Using
@@ -49,10 +52,7 @@ Public Class AsRcSummaryTests
             Next
             Dim logPath = Path.Combine(run.Work, "in.log")
             log.Save(logPath)
-            Dim summaryPath = Path.Combine(run.Work, "out.txt")
-            run.Start(ProgramRun.WinPath(logPath), ProgramRun.WinPath(summaryPath))
-            Assert.True(run.WaitExit(), "closes by itself")
-            Dim summary = ReadSummary(summaryPath)
+            Dim summary = Summarise(run, logPath)
             Assert.Contains(" 1/10  08:00:00.00  08:01:59.60     2'00.00""  Robocopy  Job1 ", summary)
             Assert.Contains("10/10  08:18:00.00  08:18:06.66        6.66""  Robocopy  Job10 ", summary)
             Assert.Contains("Total     3'00.00""", summary)
