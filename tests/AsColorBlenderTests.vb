@@ -12,9 +12,7 @@ Public Class AsColorBlenderTests
 
     Private Sub Start(ParamArray args As String())
         Run.Start(args)
-        Window = Run.WaitWindow("Ver 0.27 $")
-        Assert.NotEqual("", Window)
-        Threading.Thread.Sleep(1500)
+        Window = Run.WaitMain("Ver 0.27 $")
     End Sub
 
     Private Sub Click(controlName As String)
@@ -232,9 +230,7 @@ Public Class AsColorBlenderTests
         ' test did not start it.
         Assert.Single(Run.Processes())
         Run.Process = Nothing
-        Window = Run.WaitWindow("Ver 0.27 $")
-        Assert.NotEqual("", Window)
-        Threading.Thread.Sleep(1500)
+        Window = Run.WaitMain("Ver 0.27 $")
         Click("ButtonClose")
         Assert.True(Threading.SpinWait.SpinUntil(Function() Run.Processes().Count = 0, 30000), "Close ends")
     End Sub
@@ -247,9 +243,7 @@ Public Class AsColorBlenderTests
 
         Run.Start("/bogus")
         Assert.True(Run.Press("OK"), "unknown switch dialog")
-        Window = Run.WaitWindow("Ver 0.27 $")
-        Assert.NotEqual("", Window)
-        Threading.Thread.Sleep(1500)
+        Window = Run.WaitMain("Ver 0.27 $")
         Dim saved = MoveAndReadSettings(120, 130)
         Assert.Equal("120", saved("FormMain_Left"))
         Run.Process.Kill()

@@ -25,11 +25,13 @@ Public MustInherit Class IxveRiaProgram
         Return ProgramRun.WinPath(Path.Combine(Run.Work, name))
     End Function
 
-    Protected Sub Row(bank As Integer, number As Integer, name As String, command As String, source As String, destination As String)
+    Protected Sub Row(bank As Integer, number As Integer, name As String, command As String, source As String, destination As String,
+                      Optional checked As Boolean = False)
         Settings("DataName" & bank & number) = name
         Settings("DataCommand" & bank & number) = command
         Settings("DataSource" & bank & number) = source
         Settings("DataDestination" & bank & number) = destination
+        If checked Then Settings("DataCheckFlag" & bank & number) = "True"
     End Sub
 
     ''' <summary>A first start saves every setting; the test's values are then written in.</summary>
@@ -47,9 +49,7 @@ Public MustInherit Class IxveRiaProgram
 
     Protected Sub StartMain(ParamArray args As String())
         Run.Start(args)
-        Window = Run.WaitWindow("Ver 2.70 $")
-        Assert.NotEqual("", Window)
-        Threading.Thread.Sleep(1500)
+        Window = Run.WaitMain("Ver 2.70 $")
     End Sub
 
     Protected Sub CloseMain()
@@ -381,10 +381,8 @@ Public Class IxveRiaRunTests
     <Fact>
     Public Sub AutoRunCopiesBothRowsSummarisesKeepsTheHistoryAndCloses()
         Settings("BankName0") = "Alpha"
-        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
-        Row(0, 1, "Pics", "xcopy /E /Y", Source("src2"), Folder("dst2"))
-        Settings("DataCheckFlag00") = "True"
-        Settings("DataCheckFlag01") = "True"
+        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"), checked:=True)
+        Row(0, 1, "Pics", "xcopy /E /Y", Source("src2"), Folder("dst2"), checked:=True)
         Settings("AutoHeightFlag") = "True"
         Prepare()
         Run.Start("/AutoRun", "/AutoClose")
@@ -422,12 +420,9 @@ Public Class IxveRiaRunTests
     <Fact>
     Public Sub TheLogPathJoinsLogAndLogPlusWithAColonAndAnythingElseWithASpace()
         Settings("BankName0") = "Alpha"
-        Row(0, 0, "Plus", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
-        Row(0, 1, "Log", "robocopy /E /LOG", Source("src2"), Folder("dst2"))
-        Row(0, 2, "Other", "robocopy /E", Source("src3"), Folder("dst3"))
-        For number = 0 To 2
-            Settings("DataCheckFlag0" & number) = "True"
-        Next
+        Row(0, 0, "Plus", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"), checked:=True)
+        Row(0, 1, "Log", "robocopy /E /LOG", Source("src2"), Folder("dst2"), checked:=True)
+        Row(0, 2, "Other", "robocopy /E", Source("src3"), Folder("dst3"), checked:=True)
         Prepare()
         Run.Start("/AutoRun", "/AutoClose")
         Assert.True(Run.WaitExit(120))
@@ -443,10 +438,8 @@ Public Class IxveRiaRunTests
     <Fact>
     Public Sub ACheckedRowWhoseFolderWentMissingIsReportedTheRestCopiedAndTheBatchPauses()
         Settings("BankName0") = "Alpha"
-        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
-        Row(0, 1, "Gone", "robocopy /MIR /LOG+", Source("gone"), Folder("dst2"))
-        Settings("DataCheckFlag00") = "True"
-        Settings("DataCheckFlag01") = "True"
+        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"), checked:=True)
+        Row(0, 1, "Gone", "robocopy /MIR /LOG+", Source("gone"), Folder("dst2"), checked:=True)
         Prepare()
         StartMain()
         Directory.Delete(Path.Combine(Run.Work, "gone"), True)
@@ -465,8 +458,7 @@ Public Class IxveRiaRunTests
     <Fact>
     Public Sub RunWithAKeyHeldShowsTheBatchThenNoEndsAndYesRuns()
         Settings("BankName0") = "Alpha"
-        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"))
-        Settings("DataCheckFlag00") = "True"
+        Row(0, 0, "Docs", "robocopy /MIR /LOG+", Source("src1"), Folder("dst1"), checked:=True)
         Prepare()
         StartMain()
         HoldShiftAndClick("ButtonRun")
@@ -486,8 +478,7 @@ Public Class IxveRiaRunTests
     <Fact>
     Public Sub AnUnsupportedCommandWordIsReportedAndEndsTheProgram()
         Settings("BankName0") = "Alpha"
-        Row(0, 0, "Odd", "fastcopy /X", Source("src1"), Folder("dst1"))
-        Settings("DataCheckFlag00") = "True"
+        Row(0, 0, "Odd", "fastcopy /X", Source("src1"), Folder("dst1"), checked:=True)
         Prepare()
         StartMain()
         Click("ButtonRun")

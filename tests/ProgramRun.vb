@@ -104,6 +104,14 @@ Public Class ProgramRun
         Return ""
     End Function
 
+    ''' <summary>Waits for the program's main window and gives it time to settle after it shows.</summary>
+    Public Function WaitMain(namePattern As String) As String
+        Dim window = WaitWindow(namePattern)
+        Assert.NotEqual("", window)
+        Threading.Thread.Sleep(1500)
+        Return window
+    End Function
+
     ''' <summary>Clicks the button (or other control window) whose text is exactly the given one.</summary>
     Public Function Press(buttonText As String, Optional seconds As Integer = 30) As Boolean
         Dim id = WaitWindow("^" & buttonText & "$", seconds)
