@@ -7,7 +7,7 @@ Public Class AsRcSummaryTests
     Private Shared Function TwoJobLog(folder As String) As String
         Dim log As New RobocopyLog
         log.Job(1, 2, "Docs", "23:20:19.25", "23:21:30.50", extra:=True, diskFull:=True)
-        log.Job(2, 2, "Pics", "23:21:31.00", "23:21:40.75")
+        log.Job(2, 2, "Pics", "23:21:31.00", "23:21:40.75", speed:=1234567)
         Dim logPath = Path.Combine(folder, "in.log")
         log.Save(logPath)
         Return logPath
@@ -34,28 +34,34 @@ Public Class AsRcSummaryTests
             Assert.Contains(" 2/2   23:21:31.00  23:21:40.75        9.75""  Robocopy  Pics", summary)
             Assert.Contains("Total     1'21.00""", summary)
             Assert.Contains("エラーが 1件ありました。", summary)
+            Assert.Contains(" 69,553  Byte/Sec", summary)
+            Assert.Contains(" 1,234,567  Byte/Sec", summary)
             Assert.DoesNotContain("EXTRA", summary)
 
             summary = Summarise(run, logPath, "/EXTRA")
             Assert.Contains("Dir                EXTRA  D:\Docs\old\", summary)
             Assert.Contains("    File           EXTRA  old.txt", summary)
+
+            ' Started by bare name, with no folder in argv[0], it runs the same.
+            run.StartName = "AsRcSummary.exe"
+            Assert.Contains("Total     1'21.00""", Summarise(run, logPath))
         End Using
     End Sub
 
     <Fact>
-    Public Sub TenJobsGiveTenRowsDurationsRoundToWholeSecondsAndTheNotFoundPathKeepsItsLine()
+    Public Sub ElevenJobsGiveElevenRowsDurationsRoundToWholeSecondsAndTheNotFoundPathKeepsItsLine()
         Using run As New ProgramRun("003_AsRcSummary", "AsRcSummary")
             Dim log As New RobocopyLog
-            log.Job(1, 10, "Job1", "08:00:00.00", "08:01:59.60", notFound:=True)
-            For job = 2 To 10
-                log.Job(job, 10, "Job" & job, "08:1" & (job - 2) & ":00.00", "08:1" & (job - 2) & ":06.66")
+            log.Job(1, 11, "Job1", "08:00:00.00", "08:01:59.60", notFound:=True)
+            For job = 2 To 11
+                log.Job(job, 11, "Job" & job, "08:" & (job + 8) & ":00.00", "08:" & (job + 8) & ":06.66")
             Next
             Dim logPath = Path.Combine(run.Work, "in.log")
             log.Save(logPath)
             Dim summary = Summarise(run, logPath)
-            Assert.Contains(" 1/10  08:00:00.00  08:01:59.60     2'00.00""  Robocopy  Job1 ", summary)
-            Assert.Contains("10/10  08:18:00.00  08:18:06.66        6.66""  Robocopy  Job10 ", summary)
-            Assert.Contains("Total     3'00.00""", summary)
+            Assert.Contains(" 1/11  08:00:00.00  08:01:59.60     2'00.00""  Robocopy  Job1 ", summary)
+            Assert.Contains("11/11  08:19:00.00  08:19:06.66        6.66""  Robocopy  Job11 ", summary)
+            Assert.Contains("Total     3'06.00""", summary)
             Assert.Contains("ファイル属性を変更しています " & vbCrLf & "D:\Job1\gone.txt" & vbCrLf & "指定されたファイルが見つかりません。", summary)
         End Using
     End Sub

@@ -19,6 +19,8 @@ Public Class ProgramRun
     Public ReadOnly Home As String
     Public ReadOnly ExeName As String
     Public Process As Process
+    ''' <summary>The program's argv[0]; a bare name starts it as it would be started from its own folder.</summary>
+    Public StartName As String
     Public Output As New Text.StringBuilder
     ''' <summary>Variables set for the program on top of the test's own.</summary>
     Public ReadOnly Variables As New Dictionary(Of String, String)
@@ -29,6 +31,7 @@ Public Class ProgramRun
         Folder = Path.Combine(Work, name)
         Home = Path.Combine(Work, "home")
         ExeName = name & ".exe"
+        StartName = ".\" & ExeName
         Directory.CreateDirectory(Path.Combine(Home, "Desktop"))
         Copy(Path.Combine(Root, part, "src", "bin", Configuration, "net48"), Folder)
     End Sub
@@ -50,7 +53,7 @@ Public Class ProgramRun
 
     Public Sub Start(ParamArray args As String())
         Dim info As New ProcessStartInfo("mono") With {
-            .Arguments = String.Join(" ", {"'.\" & ExeName & "'"}.Concat(args.Select(Function(a) "'" & a & "'"))),
+            .Arguments = String.Join(" ", {"'" & StartName & "'"}.Concat(args.Select(Function(a) "'" & a & "'"))),
             .WorkingDirectory = Folder,
             .UseShellExecute = False,
             .RedirectStandardOutput = True,

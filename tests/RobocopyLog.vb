@@ -8,7 +8,7 @@ Public Class RobocopyLog
 
     Public Sub Job(number As Integer, total As Integer, name As String, startTime As String, endTime As String,
                    Optional extra As Boolean = False, Optional diskFull As Boolean = False,
-                   Optional notFound As Boolean = False)
+                   Optional notFound As Boolean = False, Optional speed As Integer = 69553)
         Dim stamp = "TimeStamp " & Str(number) & " of" & Str(total)
         Lines.Add(stamp & " Start " & startTime & "  Robocopy  " & name)
         Lines.Add("")
@@ -49,6 +49,7 @@ Public Class RobocopyLog
         Lines.Add("     ファイル:         2         2         0         0         0         0")
         Lines.Add("      バイト:      4521      4521         0         0         0         0")
         Lines.Add("       時刻:   0:01:05   0:00:00                       0:00:00   0:00:00")
+        Lines.Add("       速度:" & Right(Space(20) & speed, 20) & " バイト/秒")
         Lines.Add("   終了: 2024年2月8日 " & Left(endTime, 8))
         Lines.Add("")
         Lines.Add(stamp & " End   " & endTime & " ")

@@ -11,14 +11,14 @@ Module ModuleStartCommandAcquisition
 
         For Each CommandLineArgument In System.Environment.GetCommandLineArgs
 
-            ' Element 0 is the program's own path; it must contain a backslash and its file name a
-            ' dot.
+            ' Element 0 is the program's own path. Started by bare name, with no backslash, the path is
+            ' the program's own folder; with no dot in the file name, the base is the whole name.
             If CommandLineArgumentCounter = 0 Then
                 ExecutePathFileName = CommandLineArgument
                 ' "C:\x\App.exe" splits into "C:\x", "App.exe" and base "App".
-                ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1)
+                ExecutePathName = If(InStrRev(ExecutePathFileName, "\") = 0, Application.StartupPath, Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1))
                 ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\"))
-                ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
+                ExecuteBaseName = If(InStrRev(ExecuteFileName, ".") = 0, ExecuteFileName, Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1))
 
                 ' Built before any switch is read, so /H and unknown switches can show it.
                 HelpMessage = "フォルダー間のコピーをします。" & vbCrLf &

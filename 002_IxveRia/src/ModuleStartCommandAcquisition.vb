@@ -20,13 +20,12 @@ Module ModuleStartCommandAcquisition
                 '   実行プログラム名
                 '--------------------------------------------------
                 ExecutePathFileName = CommandArgument
-                ' Needs a backslash in the path and a dot in the file name, or Left gets a
-                ' negative length and throws. For C:\Tools\IxveRia.exe, InStrRev gives 9, so
-                ' the path is "C:\Tools", the file is "IxveRia.exe" and the base is
-                ' "IxveRia".
-                ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1)
+                ' For C:\Tools\IxveRia.exe, InStrRev gives 9, so the path is "C:\Tools", the file is
+                ' "IxveRia.exe" and the base is "IxveRia". Started by bare name, with no backslash,
+                ' the path is the program's own folder; with no dot, the base is the whole name.
+                ExecutePathName = If(InStrRev(ExecutePathFileName, "\") = 0, Application.StartupPath, Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1))
                 ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\"))
-                ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
+                ExecuteBaseName = If(InStrRev(ExecuteFileName, ".") = 0, ExecuteFileName, Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1))
 
                 ' Built while handling element 0 so that it exists before any switch can show it,
                 ' in the /H dialog or the unknown-switch dialog.

@@ -25,9 +25,10 @@ Public Class FormMain
         ' UI thread, then closes. Unlike the TextChanged handlers, this test does not check that
         ' the input file exists.
         If TextBoxInput.Text <> "" And TextBoxOutput.Text <> "" And Not WaitFlag Then
-            ' Run is disabled in the designer, and PerformClick raises Click only on an enabled
-            ' button.
+            ' Run is disabled in the designer, and PerformClick raises Click only on a button that
+            ' can be selected: enabled, on a form already shown.
             ButtonRun.Enabled = True
+            Call Me.Show()
             Call ButtonRun.PerformClick()
             Threading.Thread.Sleep(1000)
             Call Me.Close()
@@ -85,9 +86,10 @@ Public Class FormMain
         ThisSubName = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
 
         ' Placeholder rows mean a job with no summary block still prints rows of the right width.
+        Dim EmptyRow As String = "             -            .         .         .         .         .         ."
         For i = 0 To 10
-            FileData(0, i) = "             -            .         .         .         .         .         ."
-            FileData(1, i) = "             -            .         .         .         .         .         ."
+            FileData(0, i) = EmptyRow
+            FileData(1, i) = EmptyRow
         Next
         n = 0
         m = 0
@@ -111,10 +113,16 @@ Public Class FormMain
 
             ' Each Start stamp opens a new job number. The count is taken before Case 0 reads the
             ' same line, so that job's times and counts use the new index. FileData and
-            ' LogFileData have indexes 0 to 10, and jobs start at 1, so one log holds at most
-            ' ten stamped jobs, as many as an IxveRia bank has rows.
+            ' LogFileData start with indexes 0 to 10, ten stamped jobs as an IxveRia bank has rows,
+            ' and grow by one placeholder slot for each job past the tenth.
             If Strings.Left(InLineStr, 10) = "TimeStamp " And InStr(InLineStr, " Start ") <> 0 Then
                 FileDataInt = FileDataInt + 1
+                If FileDataInt > UBound(LogFileData) Then
+                    ReDim Preserve LogFileData(FileDataInt)
+                    ReDim Preserve FileData(1, FileDataInt)
+                    FileData(0, FileDataInt) = EmptyRow
+                    FileData(1, FileDataInt) = EmptyRow
+                End If
             End If
 
 
@@ -423,7 +431,9 @@ Public Class FormMain
                                     End If
                                     If Strings.Right(OutputStr, 6) = " バイト/秒" Then
                                         OutputStr = Strings.Left(OutputStr, 26) & " Byte/Sec"
-                                        s1 = Mid(OutputStr, 16, 10)
+                                        ' The cell is the nine columns 17 to 25 that the number
+                                        ' is written back to below.
+                                        s1 = Mid(OutputStr, 17, 9)
                                         Select Case InStrRev(s1, " ")
                                             Case 3, 4, 5
                                                 s1 = Strings.Right(Strings.Left(s1, 6) & "," & Strings.Right(s1, 3), 9)

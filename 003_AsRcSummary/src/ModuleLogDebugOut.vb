@@ -8,8 +8,8 @@ Module ModuleLogDebugOut
     Dim DebugOutPathName = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
     Dim DebugOutFileName = ""
     ''' <summary>
-    ''' Computed once at load in en-US, so the weekday is English on any system and is not refreshed
-    ''' after midnight.
+    ''' Computed in en-US, so the weekday is English on any system, and again for each line, so it
+    ''' follows the date after midnight.
     ''' </summary>
     Dim DayOfWeek As String = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
     Dim DebugOutFlag As Boolean = True
@@ -18,6 +18,7 @@ Module ModuleLogDebugOut
         Dim ThisMethod As String = System.Reflection.MethodBase.GetCurrentMethod.Name
 
         If DebugOutFlag Then
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
             If DebugOutFileName = "" Then
 
                 ' The name is fixed on the first call, so every later line goes to the same file.

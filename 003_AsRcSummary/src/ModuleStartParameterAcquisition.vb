@@ -18,10 +18,11 @@ Module ModuleStartParameterAcquisition
             If ParameterCount = 0 Then
                 ExecutePathFileName = Parameter
                 ' For "C:\Tools\AsRcSummary.exe": path "C:\Tools", file "AsRcSummary.exe", base
-                ' "AsRcSummary".
-                ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\", , CompareMethod.Binary) - 1)
+                ' "AsRcSummary". Started by bare name, as "AsRcSummary", the path is the program's
+                ' own folder and the base is the whole name.
+                ExecutePathName = If(InStrRev(ExecutePathFileName, "\", , CompareMethod.Binary) = 0, Application.StartupPath, Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\", , CompareMethod.Binary) - 1))
                 ExecuteFileName = Microsoft.VisualBasic.Strings.Right(ExecutePathFileName, Microsoft.VisualBasic.Strings.Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\", , CompareMethod.Binary))
-                ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".", , CompareMethod.Binary) - 1)
+                ExecuteBaseName = If(InStrRev(ExecuteFileName, ".", , CompareMethod.Binary) = 0, ExecuteFileName, Left(ExecuteFileName, InStrRev(ExecuteFileName, ".", , CompareMethod.Binary) - 1))
 
                 ' Built while reading index 0, so it is ready before any /H argument is handled.
                 HelpMessage = "robocopy.exe のログ出力を整形・要約します。" _
