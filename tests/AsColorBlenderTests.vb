@@ -145,6 +145,18 @@ Public Class AsColorBlenderTests
         ProgramRun.Xdotool("key Tab")
         Threading.Thread.Sleep(700)
         Assert.Equal(Color.FromArgb(200, 192, 0), Sample("Button03on"))
+        ' Text that is no number from 0 to 255 is not stored, and the box shows the stored one again.
+        For Each typed In {"abc", "300"}
+            Click("TextBoxOnRed")
+            ProgramRun.Xdotool("key ctrl+a")
+            ProgramRun.Xdotool("type " & typed)
+            ProgramRun.Xdotool("key Tab")
+            Threading.Thread.Sleep(700)
+            Click("TextBoxOnRed")
+            ProgramRun.Xdotool("key ctrl+a ctrl+c")
+            Threading.Thread.Sleep(300)
+            Assert.Equal("200", Clipboard())
+        Next
         Assert.Equal("200", MoveAndReadSettings(310, 310)("ColorOnRed"))
     End Sub
 

@@ -30,10 +30,11 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    ' Integer.Parse throws on empty or non-numeric text. The setting then keeps its old value and
-    ' the button is not refreshed. No 0–255 range check is made here. The same holds for the other
-    ' seven handlers.
-    My.Settings.Item("ColorOnAlpha") = Integer.Parse(TextBoxOnAlpha.Text)
+    ' Only a number from 0 to 255 is stored. Empty, non-numeric or out-of-range text leaves the
+    ' setting as it was, and ButtonBackColorSetting puts that value back in the box. The same holds
+    ' for the other seven handlers.
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOnAlpha.Text, ColorValue) Then My.Settings.Item("ColorOnAlpha") = CInt(ColorValue)
 
     ' This runs after the setting is stored. Unlike ResizeEnd, this handler does not call Save.
     ButtonBackColorSetting(ThisMethodName)
@@ -45,7 +46,8 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    My.Settings.Item("ColorOnRed") = Integer.Parse(TextBoxOnRed.Text)
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOnRed.Text, ColorValue) Then My.Settings.Item("ColorOnRed") = CInt(ColorValue)
 
     ButtonBackColorSetting(ThisMethodName)
 
@@ -56,7 +58,8 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    My.Settings.Item("ColorOnGreen") = Integer.Parse(TextBoxOnGreen.Text)
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOnGreen.Text, ColorValue) Then My.Settings.Item("ColorOnGreen") = CInt(ColorValue)
 
     ButtonBackColorSetting(ThisMethodName)
 
@@ -67,7 +70,8 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    My.Settings.Item("ColorOnBlue") = Integer.Parse(TextBoxOnBlue.Text)
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOnBlue.Text, ColorValue) Then My.Settings.Item("ColorOnBlue") = CInt(ColorValue)
 
     ButtonBackColorSetting(ThisMethodName)
 
@@ -78,7 +82,8 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    My.Settings.Item("ColorOffAlpha") = Integer.Parse(TextBoxOffAlpha.Text)
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOffAlpha.Text, ColorValue) Then My.Settings.Item("ColorOffAlpha") = CInt(ColorValue)
 
     ButtonBackColorSetting(ThisMethodName)
 
@@ -89,7 +94,8 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    My.Settings.Item("ColorOffRed") = Integer.Parse(TextBoxOffRed.Text)
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOffRed.Text, ColorValue) Then My.Settings.Item("ColorOffRed") = CInt(ColorValue)
 
     ButtonBackColorSetting(ThisMethodName)
 
@@ -100,7 +106,8 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    My.Settings.Item("ColorOffGreen") = Integer.Parse(TextBoxOffGreen.Text)
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOffGreen.Text, ColorValue) Then My.Settings.Item("ColorOffGreen") = CInt(ColorValue)
 
     ButtonBackColorSetting(ThisMethodName)
 
@@ -111,7 +118,8 @@ Partial Public Class FormMain
     Dim ThisMethodName As String =
       ThisFormName & "." + (MethodBase.GetCurrentMethod().Name)
 
-    My.Settings.Item("ColorOffBlue") = Integer.Parse(TextBoxOffBlue.Text)
+    Dim ColorValue As Byte
+    If Byte.TryParse(TextBoxOffBlue.Text, ColorValue) Then My.Settings.Item("ColorOffBlue") = CInt(ColorValue)
 
     ButtonBackColorSetting(ThisMethodName)
 

@@ -59,25 +59,29 @@ Public Class FormSetting
         ' FormSetting_Left, FormSetting_Top and so on. ResizeEnd writes the same keys.
         Me.Left = My.Settings(Me.Name + "_Left")
         Me.Top = My.Settings(Me.Name + "_Top")
-        Me.Width = My.Settings(Me.Name + "_Width")
-        Me.Height = My.Settings(Me.Name + "_Height")
         Me.MaximizeBox = CBool(My.Settings(Me.Name + "_MaximizeBox"))
 
         If MaximizeBox Then
 
-            ' Only the bitmap's size is used. It lifts MaximumSize from the designer's 1280x800 to
-            ' the primary screen bounds, for example 1920x1080.
+            ' Only the bitmap's size is used, and it is then released. It lifts MaximumSize from the
+            ' designer's 1280x800 to the primary screen bounds, for example 1920x1080.
             Dim Bmp As Bitmap = New Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
             MaximumSize = Bmp.Size
+            Bmp.Dispose()
 
         End If
+        ' The size is set once the cap is raised, so a stored size past 1280x800 is kept.
+        Me.Width = My.Settings(Me.Name + "_Width")
+        Me.Height = My.Settings(Me.Name + "_Height")
 
         ' Both tests are always evaluated because Or does not short-circuit. The dialog defaults
         ' to No, which keeps the stored position.
         If Me.Left <= WindowLimitX Or Me.Top <= 0 Then
 
-            Stop
-            Stop
+            If (System.Diagnostics.Debugger.IsAttached) Then
+                Stop
+                Stop
+            End If
 
             DialogMessage = "フォームの表示位置は次のとおりです。" + vbCrLf + vbCrLf +
                 "    FoemSetting.Left,Top = " + CStr(Me.Left) + "," + CStr(Me.Top) + vbCrLf + vbCrLf +
@@ -233,9 +237,9 @@ Public Class FormSetting
             My.Settings(Me.Name + "_Top") = Me.Top
             My.Settings(Me.Name + "_Width") = Me.Width
             My.Settings(Me.Name + "_Height") = Me.Height
-            ' Save writes every setting, so grid edits not yet saved are stored on any resize too,
-            ' and a later Return can no longer discard them.
-            My.Settings.Save()
+            ' Save writes every setting, so while grid edits wait for Save the bounds are left to
+            ' that Save, and Return can still discard the edits.
+            If ButtonSave.Enabled = False Then My.Settings.Save()
         End If
 
     End Sub
@@ -295,7 +299,8 @@ Public Class FormSetting
 
         ' With /select and a quoted path, Explorer opens the folder and highlights the file, and
         ' spaces in the path survive.
-        Dim dummy1 = System.Diagnostics.Process.Start("EXPLORER.EXE", "/select,""" + UserConfigFilePath + """")
+        Using dummy1 = System.Diagnostics.Process.Start("EXPLORER.EXE", "/select,""" + UserConfigFilePath + """")
+        End Using
 
         ButtonReturn.Select()
     End Sub
@@ -305,7 +310,8 @@ Public Class FormSetting
         Dim FromMethodName = ThisFormName + "." + ThisMethodName
 
         ' The quotes keep a path with spaces as a single argument to Notepad.
-        Dim dummy1 = System.Diagnostics.Process.Start("NotePad.EXE", """" + UserConfigFilePath + """")
+        Using dummy1 = System.Diagnostics.Process.Start("NotePad.EXE", """" + UserConfigFilePath + """")
+        End Using
 
         ButtonReturn.Select()
     End Sub
