@@ -112,6 +112,7 @@ Public Class IxveRiaTests
         Settings("BankName0") = "Alpha"
         Settings("BackColor0") = "0,0,255"
         Settings("BankName5") = "Beta"
+        Settings("ForeColor5") = "0,O,0"
         Settings("BackColor5") = "300,0,0"
         Settings("LastDateTime5") = Format(Now, "yyyy/MM/dd") & " 12:34:56"
         Settings("BankNameLast") = "Alpha"
@@ -131,7 +132,9 @@ Public Class IxveRiaTests
         ProgramRun.Xdotool("mousemove " & entry.X & " " & entry.Y)
         Threading.Thread.Sleep(300)
         ProgramRun.Xdotool("mouseup 1")
-        Assert.True(Run.Press("OK"), "bad colour dialog")
+        Assert.True(Run.Press("OK"), "colour that is no number dialog")
+        Threading.Thread.Sleep(1000)
+        Assert.True(Run.Press("OK"), "colour out of range dialog")
         Threading.Thread.Sleep(1000)
         Assert.True(Has("BetaRow"))
         Assert.True(Has("     Today 12:34:56"))
@@ -171,6 +174,12 @@ Public Class IxveRiaTests
 
         Run.Start()
         Assert.True(Run.Press("Cancel"))
+        Assert.True(Run.WaitExit(30))
+
+        ' With no desktop folder for the error log, the failure is shown and the program ends.
+        Directory.Delete(Path.Combine(Run.Home, "Desktop"), True)
+        Run.Start()
+        Assert.True(Run.Press("OK"), "error log failure")
         Assert.True(Run.WaitExit(30))
     End Sub
 
@@ -453,6 +462,15 @@ Public Class IxveRiaRunTests
         Assert.False(Copied("dst2"))
         Assert.Equal(Yellow, Pixel("ButtonRun"))
         Assert.True(Shows("^     Today [0-9][0-9]:[0-9][0-9]:[0-9][0-9]$"))
+
+        ' With the folder of every checked row missing, the run still ends with its history kept.
+        Click("ButtonRun")
+        Directory.Delete(Path.Combine(Run.Work, "src1"), True)
+        Directory.Delete(Path.Combine(Run.Work, "gone"), True)
+        Click("ButtonRun")
+        Dim runs = Function() Directory.GetFiles(Path.Combine(Run.Folder, "IxveRia_Logging")).Where(Function(f) f.EndsWith(".Log")).Sum(Function(f) ReadSjis(f).Split({"---------- ---"}, StringSplitOptions.None).Length - 1)
+        Assert.True(Threading.SpinWait.SpinUntil(Function() runs() = 2, 90000), "second run in the history")
+        Assert.NotEqual("", Run.WaitWindow("^Reset$", 30))
     End Sub
 
     <Fact>

@@ -9,11 +9,7 @@ Public Class FormGuide
         Me.Text = DialogTitle & Me.Text
         '
         Me.Left = My.Settings(Me.Name & "_Left")
-        ' The stored size is clamped by MinimumSize and by the designer's MaximumSize, because the
-        ' cap is raised to the screen size only further down.
         Me.Top = My.Settings(Me.Name & "_Top")
-        Me.Width = My.Settings(Me.Name & "_Width")
-        Me.Height = My.Settings(Me.Name & "_Height")
         '
         '　マニュアルの有無を記録する。
         ButtonManual.Enabled = System.IO.File.Exists(ExecutePathName & "\" & ManualFileName)
@@ -24,9 +20,14 @@ Public Class FormGuide
             '　最大画面のサイズを求める。
             Dim tmpbit As New Drawing.Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
             ' The bitmap serves only to read the primary screen size, which replaces the
-            ' designer's 1280x800 cap so that maximizing fills the whole screen.
+            ' designer's 1280x800 cap so that maximizing fills the whole screen. It is then released.
             Me.MaximumSize = tmpbit.Size
+            tmpbit.Dispose()
         End If
+        ' The stored size is set once the cap is raised, so it is clamped only by MinimumSize and
+        ' by the screen.
+        Me.Width = My.Settings(Me.Name & "_Width")
+        Me.Height = My.Settings(Me.Name & "_Height")
         '
         If Me.Left <= WindowLimitX Or Me.Top <= 0 Then
             DialogMessage = "フォームの表示位置は次のとおりです。" & vbCrLf & vbCrLf _

@@ -184,12 +184,15 @@ Partial Public Class FormMain
 
         LogEndLine = ""
         LogEndCounter = 0
+        DayOfWeek = Now().ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
 
         ' Robocopy_Log_Start was set False above, so these deletes are always written and the
         ' summary block below always runs. Old files must go first because the timestamp and XCOPY
-        ' lines append with >>.
+        ' lines append with >>. The log is made again empty, so it is there for the summary and the
+        ' backup copy even when no row is copied.
         If Robocopy_Log_Start = False Then
             sw.Write(BatHeadSpace & "if exist " & RobocopyLogPathFileName & " del " & RobocopyLogPathFileName & sw.NewLine)
+            sw.Write(BatHeadSpace & "type nul >> " & RobocopyLogPathFileName & sw.NewLine)
             sw.Write(BatHeadSpace & "if exist " & SummaryPathFileName & " del " & SummaryPathFileName & sw.NewLine)
             Robocopy_Log_Start = True
         End If
@@ -238,9 +241,9 @@ Partial Public Class FormMain
                 SourceDrive = TextBoxCommandArray(i).Text
                 ' Splits the command text at its first space: "robocopy /MIR /LOG+" gives
                 ' SourceFolder "robocopy" and CommandOption "/MIR /LOG+". The added space lets a
-                ' text with no space still yield its whole text as SourceFolder.
+                ' text with no space still yield its whole text as SourceFolder and no option.
                 SourceFolder = Microsoft.VisualBasic.Left(SourceDrive & " ", InStr((SourceDrive & " "), " ") - 1)
-                CommandOption = Microsoft.VisualBasic.Right(SourceDrive, Len(SourceDrive) - InStr(SourceDrive, " "))
+                CommandOption = Mid(SourceDrive, InStr((SourceDrive & " "), " ") + 1)
                 CommandType = ""
 
                 Select Case UCase(SourceFolder)
@@ -535,7 +538,7 @@ Partial Public Class FormMain
 
             For i = 0 To CheckBoxNameArray.Length - 1
 
-                If (CheckBoxNameArray(i).Checked = True) And Directory.Exists(TextBoxSourceArray(i).Text) = True And Directory.Exists(TextBoxDestinationArray(i).Text) = True Then
+                If (CheckBoxNameArray(i).Enabled = True) And (CheckBoxNameArray(i).Checked = True) And Directory.Exists(TextBoxSourceArray(i).Text) = True And Directory.Exists(TextBoxDestinationArray(i).Text) = True Then
                     ' Only "X:" style paths get the destination volume's label; other paths get
                     ' the timestamp alone.
                     If Mid(TextBoxDestinationArray(i).Text, 2, 1) = ":" Then

@@ -11,9 +11,10 @@ Partial Public Class FormMain
     ' maximum size is capped at the primary screen bounds.
     MaximizeBox = My.Settings(Me.Name & "_MaximizeBox")
     If MaximizeBox = True Then
-      ' Create a new bitmap.
+      ' Create a new bitmap, read its size and release it.
       Dim bmp As New Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
       MaximumSize = bmp.Size
+      bmp.Dispose()
     End If
 
     '///// BankName をセット
@@ -150,8 +151,16 @@ Partial Public Class FormMain
 #End Region 'Control の Original Data
 
 #Region "Check の動作で CheckBoxName_Click が走るように設定。"
-    ' One shared handler per event serves all ten rows.
+    ' One shared handler per event serves all ten rows. Each is removed before it is added, so a
+    ' later load, or a Handles clause on row 0, leaves one copy of it.
     For i = 0 To CheckBoxNameArray.Length - 1
+      RemoveHandler CheckBoxNameArray(i).Click, AddressOf CheckBoxNameUpdate_Click
+      RemoveHandler TextBoxCommandArray(i).Click, AddressOf TextBoxCommandUpdate_Click
+      RemoveHandler TextBoxSourceArray(i).Click, AddressOf TextBoxSourceUpdate_Click
+      RemoveHandler TextBoxDestinationArray(i).Click, AddressOf TextBoxDestinationUpdate_Click
+      RemoveHandler TextBoxCommandArray(i).Leave, AddressOf TextBoxCommandUpdate_Leave
+      RemoveHandler TextBoxSourceArray(i).Leave, AddressOf TextBoxSourceUpdate_Leave
+      RemoveHandler TextBoxDestinationArray(i).Leave, AddressOf TextBoxDestinationUpdate_Leave
       AddHandler CheckBoxNameArray(i).Click, AddressOf CheckBoxNameUpdate_Click
       AddHandler TextBoxCommandArray(i).Click, AddressOf TextBoxCommandUpdate_Click
       AddHandler TextBoxSourceArray(i).Click, AddressOf TextBoxSourceUpdate_Click

@@ -127,15 +127,16 @@ Partial Public Class FormMain
             ' one, InStr and InStrRev agree and the text is treated as a colour name.
             If (InStr(ForeColorString, ",") <> InStrRev(ForeColorString, ",")) Then
                 ' Text before the first comma is the red part: for "255,128,0" the first comma is
-                ' at 4, so Left takes "255".
-                Dim Red As Integer = Strings.Left(ForeColorString, InStr(ForeColorString, ",") - 1)
-                Dim Green As Integer = Mid(ForeColorString, InStr(ForeColorString, ",") + 1, InStrRev(ForeColorString, ",") - InStr(ForeColorString, ","))
-                ' Text after the last comma is the blue part: for "255,128,0" the length is 9 and
-                ' the last comma is at 8, so Right takes "0".
-                Dim Blue As Integer = Strings.Right(ForeColorString, Len(ForeColorString) - InStrRev(ForeColorString, ","))
-                ' Color.FromArgb throws for any part outside 0 to 255, which sends the setting to
-                ' the error branch.
+                ' at 4, so Left takes "255". A part that is no number sends the setting to the
+                ' error branch, as one out of range does.
                 Try
+                    Dim Red As Integer = Strings.Left(ForeColorString, InStr(ForeColorString, ",") - 1)
+                    Dim Green As Integer = Mid(ForeColorString, InStr(ForeColorString, ",") + 1, InStrRev(ForeColorString, ",") - InStr(ForeColorString, ",") - 1)
+                    ' Text after the last comma is the blue part: for "255,128,0" the length is 9 and
+                    ' the last comma is at 8, so Right takes "0".
+                    Dim Blue As Integer = Strings.Right(ForeColorString, Len(ForeColorString) - InStrRev(ForeColorString, ","))
+                    ' Color.FromArgb throws for any part outside 0 to 255, which sends the setting to
+                    ' the error branch.
                     TextBoxBankName.ForeColor = Color.FromArgb(Red, Green, Blue)
                 Catch ex As Exception
                     ForeColorErrorFlag = True
@@ -146,6 +147,8 @@ Partial Public Class FormMain
             Else ' RGB記述でない場合（＝文字色名称の場合）は下記のとおり処理
                 Try
                     Dim ForeColorName As Color = Color.FromName(ForeColorString)
+                    ' FromName does not throw for an unknown name, so that is sent to the error branch here.
+                    If Not ForeColorName.IsKnownColor Then Throw New ArgumentException(ForeColorString)
                     TextBoxBankName.ForeColor = ForeColorName
                 Catch ex As Exception
                     ForeColorErrorFlag = True
@@ -161,10 +164,10 @@ Partial Public Class FormMain
         Else
             Dim BackColorString As String = My.Settings("BackColor" & Bank)
             If (InStr(BackColorString, ",") <> InStrRev(BackColorString, ",")) Then
-                Dim Red As Integer = Strings.Left(BackColorString, InStr(BackColorString, ",") - 1)
-                Dim Green As Integer = Mid(BackColorString, InStr(BackColorString, ",") + 1, InStrRev(BackColorString, ",") - InStr(BackColorString, ","))
-                Dim Blue As Integer = Strings.Right(BackColorString, Len(BackColorString) - InStrRev(BackColorString, ","))
                 Try
+                    Dim Red As Integer = Strings.Left(BackColorString, InStr(BackColorString, ",") - 1)
+                    Dim Green As Integer = Mid(BackColorString, InStr(BackColorString, ",") + 1, InStrRev(BackColorString, ",") - InStr(BackColorString, ",") - 1)
+                    Dim Blue As Integer = Strings.Right(BackColorString, Len(BackColorString) - InStrRev(BackColorString, ","))
                     TextBoxBankName.BackColor = Color.FromArgb(Red, Green, Blue)
                 Catch ex As Exception
                     BackColorErrorFlag = True
@@ -175,6 +178,7 @@ Partial Public Class FormMain
             Else
                 Try
                     Dim BackColorName As Color = Color.FromName(BackColorString)
+                    If Not BackColorName.IsKnownColor Then Throw New ArgumentException(BackColorString)
                     TextBoxBankName.BackColor = BackColorName
                 Catch ex As Exception
                     BackColorErrorFlag = True
@@ -208,7 +212,7 @@ Partial Public Class FormMain
             Next
             ' The limits are loosened first so the height set below is not clamped by the limits
             ' left from an earlier row count.
-            Me.MaximumSize = New Size(1280, FormMainHeightMax)
+            Me.MaximumSize = New Size(FormMainWidthMax, FormMainHeightMax)
             Me.MinimumSize = New Size(734, 125 + 8)
             ' Row 0 is never hidden; only rows 1 to 9 follow the row count.
             For i = 1 To CheckBoxNameArray.Length - 1

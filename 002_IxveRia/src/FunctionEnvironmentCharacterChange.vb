@@ -89,7 +89,7 @@ LABEL_ReturnEnvironmentAcquisition:
                     "      CallModule = " & CallModule & vbCrLf &
                     "OriginalPathName = " & OriginalPathName & vbCrLf &
                     "        ItemName = " & ItemName & vbCrLf &
-                    "       CallCount = " & CallCount.ToString & CStr(CallCount + 1) & vbCrLf &
+                    "       CallCount = " & CallCount.ToString & vbCrLf &
                     "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf &
                     "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf &
                     "項目名  " & ItemName & vbCrLf &
@@ -103,7 +103,7 @@ LABEL_ReturnEnvironmentAcquisition:
                                          "    はい : 表示して継続    いいえ : 非表示で継続    キャンセル : 終了"
 
                 If ErrorsContinueFlag = False Then
-                    DialogAnswer = MsgBox(DialogMessage, vbCritical + vbQuestion + vbYesNoCancel, DialogTitle)
+                    DialogAnswer = MsgBox(DialogMessage, vbQuestion + vbYesNoCancel, DialogTitle)
                     ' The MsgBox results are Cancel = 2 and No = 7. Yes continues and keeps
                     ' showing later errors, and Cancel ends the process at once.
                     Select Case DialogAnswer
@@ -130,7 +130,7 @@ LABEL_ReturnEnvironmentAcquisition:
                     "      CallModule = " & CallModule & vbCrLf &
                     "OriginalPathName = " & OriginalPathName & vbCrLf &
                     "        ItemName = " & ItemName & vbCrLf &
-                    "       CallCount = " & CallCount.ToString & CStr(CallCount + 1) & vbCrLf &
+                    "       CallCount = " & CallCount.ToString & vbCrLf &
                     "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf &
                     "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf &
                     "項目名  " & ItemName & vbCrLf & vbCrLf &
@@ -143,7 +143,7 @@ LABEL_ReturnEnvironmentAcquisition:
                                        "継続しますか？" & vbCrLf & vbCrLf &
                                        "    はい : 表示して継続    いいえ : 非表示で継続    キャンセル : 終了"
             If ErrorsContinueFlag = False Then
-                DialogAnswer = MsgBox(DialogMessage, vbCritical + vbQuestion + vbYesNoCancel, DialogTitle)
+                DialogAnswer = MsgBox(DialogMessage, vbQuestion + vbYesNoCancel, DialogTitle)
                 Select Case DialogAnswer
                     Case 2                               ' キャンセル
                         End
@@ -171,7 +171,7 @@ LABEL_ReturnEnvironmentAcquisition:
                     "      CallModule = " & CallModule & vbCrLf &
                     "OriginalPathName = " & OriginalPathName & vbCrLf &
                     "        ItemName = " & ItemName & vbCrLf &
-                    "       CallCount = " & CallCount.ToString & CStr(CallCount + 1) & vbCrLf &
+                    "       CallCount = " & CallCount.ToString & vbCrLf &
                     "      ErrorCount = " & ErrorCount.ToString & vbCrLf & vbCrLf &
                     "環境変数の展開に失敗しました。" & vbCrLf & vbCrLf &
                     "項目名  " & ItemName & vbCrLf &
@@ -184,7 +184,7 @@ LABEL_ReturnEnvironmentAcquisition:
                                        "継続しますか？" & vbCrLf & vbCrLf &
                                        "    はい : 表示して継続    いいえ : 非表示で継続    キャンセル : 終了"
             If ErrorsContinueFlag = False Then
-                DialogAnswer = MsgBox(DialogMessage, vbCritical + vbQuestion + vbYesNoCancel, DialogTitle)
+                DialogAnswer = MsgBox(DialogMessage, vbQuestion + vbYesNoCancel, DialogTitle)
                 Select Case DialogAnswer
                     Case 2                               ' キャンセル
                         End

@@ -22,7 +22,7 @@ Module FunctionFolderResolution                                                 
                                 "呼び出し元モジュール名" & vbCrLf &
                                 CallModule & vbCrLf & vbCrLf &
                                 "無視して継続します。"
-            DialogAnswer = MsgBox(DialogMessage, vbQuestion + vbYesNo + vbCritical, DialogTitle)
+            DialogAnswer = MsgBox(DialogMessage, vbQuestion + vbYesNo, DialogTitle)
             If DialogAnswer = vbYes Then
                 FuncFolderResolution = ""
                 Exit Function
@@ -43,10 +43,15 @@ Module FunctionFolderResolution                                                 
         '   ネットワークパス
         '===============================================================================
         If Left(WorkFolder, 2) = "\\" Then
-            ' Needs a backslash after the server name. For "\\srv\share\a", InStr(3) gives 6, so
-            ' the first line is "\\srv" and "\share\a" remains.
-            ReturnString = HeadTitle & Left(WorkFolder, InStr(3, WorkFolder, "\") - 1) & vbCrLf
-            WorkFolder = Right(WorkFolder, Len(WorkFolder) - InStr(3, WorkFolder, "\") + 1)
+            ' For "\\srv\share\a", InStr(3) gives 6, so the first line is "\\srv" and "\share\a"
+            ' remains. A server name alone, as the drive branch does, is the whole first line.
+            If InStr(3, WorkFolder, "\") = 0 Then
+                ReturnString = HeadTitle & WorkFolder & vbCrLf
+                WorkFolder = ""
+            Else
+                ReturnString = HeadTitle & Left(WorkFolder, InStr(3, WorkFolder, "\") - 1) & vbCrLf
+                WorkFolder = Right(WorkFolder, Len(WorkFolder) - InStr(3, WorkFolder, "\") + 1)
+            End If
         Else
             '===============================================================================
             '   ドライブパス

@@ -6,8 +6,8 @@ Module ModuleLogErrorOut
     Private LogErrorOutFileName As String = ""
     Private HeaderOutFlag As Boolean = False
     ''' <summary>
-    ''' Public, unlike the private field of the same name in ModuleLogOut, and fixed when the module
-    ''' first loads.
+    ''' Public, unlike the private field of the same name in ModuleLogOut. Set when the module first
+    ''' loads, and again at each Run for the names and history lines it writes.
     ''' </summary>
     Public DayOfWeek As String = (Now().ToString("ddd", CultureInfo.CreateSpecificCulture("en-US")))
 
@@ -53,9 +53,9 @@ Module ModuleLogErrorOut
             '   エラー処理
             '--------------------------------------------------
         Catch ex As Exception
-            ' The failure text is passed back to LogErrorOut, and the process then ends with End.
+            ' The log cannot take the failure text, so it is shown, and the process then ends with End.
             DialogMessage = " ■ ModuleNmae = " & ThisMethod & " LineNoumber = 59" & vbCrLf & ex.Message
-            LogErrorOut(ThisMethod, DialogMessage)
+            DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)
             End
         End Try
     End Sub

@@ -5,8 +5,8 @@ Module ModuleLogOut
     Private LogOutPathName As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
     Private LogOutFileName As String = ""
     ''' <summary>
-    ''' Computed once, with en-US abbreviations (Sun, Mon, ...), so it is not updated if a run
-    ''' passes midnight.
+    ''' Computed with en-US abbreviations (Sun, Mon, ...), and again for each entry, so it follows
+    ''' the date if a run passes midnight.
     ''' </summary>
     Private DayOfWeek As String = (Now().ToString("ddd", CultureInfo.CreateSpecificCulture("en-US")))
 
@@ -17,6 +17,7 @@ Module ModuleLogOut
         '       ログ出力処理
         '===============================================================================
         If LogOutFlag Then
+            DayOfWeek = Now().ToString("ddd", CultureInfo.CreateSpecificCulture("en-US"))
             ' The name is fixed by the first write, so every entry in one run is appended to the
             ' same file.
             If LogOutFileName = "" Then
