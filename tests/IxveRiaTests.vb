@@ -466,6 +466,7 @@ Public Class IxveRiaRunTests
         ' With the folder of every checked row missing, the run still ends with its history kept.
         Click("ButtonRun")
         Directory.Delete(Path.Combine(Run.Work, "src1"), True)
+        ' Folder("gone") in the assertion above made that folder again.
         Directory.Delete(Path.Combine(Run.Work, "gone"), True)
         Click("ButtonRun")
         Dim runs = Function() Directory.GetFiles(Path.Combine(Run.Folder, "IxveRia_Logging")).Where(Function(f) f.EndsWith(".Log")).Sum(Function(f) ReadSjis(f).Split({"---------- ---"}, StringSplitOptions.None).Length - 1)
