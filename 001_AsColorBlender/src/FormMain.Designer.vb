@@ -1116,10 +1116,10 @@ Partial Class FormMain
         Me.PictureBox0206.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox0206.TabIndex = 101
         Me.PictureBox0206.TabStop = False
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeComponentGrid()
+        InitializeComponentButtons()
+        InitializeComponentForm()
+        InitializeComponentEnd()
 
     End Sub
 End Class

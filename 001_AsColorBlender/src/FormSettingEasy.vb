@@ -299,7 +299,7 @@ Public Class FormSetting
 
         ' With /select and a quoted path, Explorer opens the folder and highlights the file, and
         ' spaces in the path survive.
-        Using dummy1 = System.Diagnostics.Process.Start("EXPLORER.EXE", "/select,""" + UserConfigFilePath + """")
+        Using System.Diagnostics.Process.Start("EXPLORER.EXE", "/select,""" + UserConfigFilePath + """")
         End Using
 
         ButtonReturn.Select()
@@ -310,7 +310,7 @@ Public Class FormSetting
         Dim FromMethodName = ThisFormName + "." + ThisMethodName
 
         ' The quotes keep a path with spaces as a single argument to Notepad.
-        Using dummy1 = System.Diagnostics.Process.Start("NotePad.EXE", """" + UserConfigFilePath + """")
+        Using System.Diagnostics.Process.Start("NotePad.EXE", """" + UserConfigFilePath + """")
         End Using
 
         ButtonReturn.Select()
@@ -347,10 +347,10 @@ Public Class FormSetting
         End If
 
         SWSettingErrorLog.Write(Format(Now, "yyyy/MM/dd") + "  " + Format(Now, "HH:mm:ss.fff") + vbCrLf)              ' Sequence区切り
-        SWSettingErrorLog.Write(Format("----------------------------------------------------------------" + vbCrLf))        ' LineItem区切り
-        SWSettingErrorLog.Write(Format("    ErrorCount = " + CStr(ErrorLogCount.ToString + vbCrLf)))  ' LineItem区切り
+        SWSettingErrorLog.Write("----------------------------------------------------------------" + vbCrLf)        ' LineItem区切り
+        SWSettingErrorLog.Write("    ErrorCount = " + ErrorLogCount.ToString + vbCrLf)  ' LineItem区切り
         SWSettingErrorLog.Write(ErrorMessage + vbCrLf)
-        SWSettingErrorLog.Write(Format("----------------------------------------------------------------" + vbCrLf))        ' LineItem区切り
+        SWSettingErrorLog.Write("----------------------------------------------------------------" + vbCrLf)        ' LineItem区切り
         SWSettingErrorLog.Write(vbCrLf) ' TimeStamp区切り
         SWSettingErrorLog.Close()
 

@@ -27,7 +27,7 @@ Module FunctionFolderResolution
                             vbCrLf & CallModule &
                             vbCrLf &
                             vbCrLf & "無視して継続します。"
-            DialogAnswer = MsgBox(DialogMessage, vbYesNo + 48, DialogTitle)
+            DialogAnswer = MsgBox(DialogMessage, vbYesNo + vbExclamation, DialogTitle)
             If DialogAnswer = vbYes Then
                 ' Yes ボタンが押された
                 FuncFolderResolution = ""

@@ -5,7 +5,7 @@ Partial Class FormMain
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeComponentEnd()
         CType(Me.PictureBox1406, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1506, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1606, System.ComponentModel.ISupportInitialize).EndInit()

@@ -20,7 +20,7 @@ Partial Public Class FormMain
         Dim ColorZ As Integer = ColorBaseZ + ColorBaseZs
         Dim ColorR As Integer = 0
         Dim ColorG As Integer = 0
-        Dim ColorB As String = 0
+        Dim ColorB As Integer = 0
         Dim IndexX As Integer = 0
         Dim IndexY As Integer = 0
         ' It is incremented before each use, so cells are filled 0 to 255 in row order, and
@@ -66,28 +66,28 @@ Partial Public Class FormMain
                 Select Case ColorNameX & ColorNameY
                     Case "RedBlue"
                         ColorR = ColorX
-                        ColorG = ColorY
-                        ColorB = ColorZ
+                        ColorB = ColorY
+                        ColorG = ColorZ
                     Case "RedGreen"
                         ColorR = ColorX
-                        ColorG = ColorZ
-                        ColorB = ColorY
+                        ColorB = ColorZ
+                        ColorG = ColorY
                     Case "BlueRed"
                         ColorR = ColorY
-                        ColorG = ColorX
-                        ColorB = ColorZ
+                        ColorB = ColorX
+                        ColorG = ColorZ
                     Case "BlueGreen"
                         ColorR = ColorZ
-                        ColorG = ColorX
-                        ColorB = ColorY
+                        ColorB = ColorX
+                        ColorG = ColorY
                     Case "GreenRed"
                         ColorR = ColorY
-                        ColorG = ColorZ
-                        ColorB = ColorX
+                        ColorB = ColorZ
+                        ColorG = ColorX
                     Case "GreenBlue"
                         ColorR = ColorZ
-                        ColorG = ColorY
-                        ColorB = ColorX
+                        ColorB = ColorY
+                        ColorG = ColorX
                     Case Else
                         MsgBox("Color error!")
                         End
@@ -99,13 +99,9 @@ Partial Public Class FormMain
                 If (ColorR > 255 Or ColorG > 255 Or ColorB > 255) Then
                     PictureBoxArray(IndexP).BackColor = Color.FromArgb(255, 255, 255)
                 Else
-                    ' In this method ColorG and ColorB hold each other's channel. The cases
-                    ' above put the blue value in ColorG and the green value in ColorB, and
-                    ' passing ColorB as green and ColorG as blue here swaps them back. Change
-                    ' the cases and this argument order together, or the grid stops matching
-                    ' the values the click handler copies. The alpha sum must stay within 0 to
-                    ' 255, or FromArgb throws ArgumentException.
-                    PictureBoxArray(IndexP).BackColor = Color.FromArgb(ColorBaseA + ColorBaseAs, ColorR, ColorB, ColorG)
+                    ' The alpha sum must stay within 0 to 255, or FromArgb throws
+                    ' ArgumentException.
+                    PictureBoxArray(IndexP).BackColor = Color.FromArgb(ColorBaseA + ColorBaseAs, ColorR, ColorG, ColorB)
                 End If
             Next
         Next

@@ -2,7 +2,7 @@ Partial Class FormMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponentGrid()
         '
         'PictureBox0306
         '

@@ -331,7 +331,7 @@ Partial Public Class FormMain
                 "        X , Y  :  " & CStr(S.Bounds.X) & " , " & CStr(S.Bounds.Y) & vbCrLf &
                 " 高さ x 幅  :  " & CStr(S.Bounds.Height) & " x " & CStr(S.Bounds.Width) & vbCrLf & vbCrLf
             '
-            If S.Bounds.X < WindowLimitX Then WindowLimitX = CInt(S.Bounds.X)
+            If S.Bounds.X < WindowLimitX Then WindowLimitX = S.Bounds.X
             '
         Next
         DialogMessage = DialogMessage & "    x Limit  :  " & CStr(WindowLimitX)

@@ -7,7 +7,7 @@ Partial Class FormMain
     '''コード エディタで変更しないでください。
     '''</summary>
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentForm()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormMain))
         Me.Button02on.BackColor = System.Drawing.SystemColors.Control
         Me.Button02on.Location = New System.Drawing.Point(754, 257)

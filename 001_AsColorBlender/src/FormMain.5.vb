@@ -1,5 +1,0 @@
-Partial Public Class FormMain
-    Inherits Form
-
-    'PictureBoxes
-End Class
