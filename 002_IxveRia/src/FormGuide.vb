@@ -18,11 +18,11 @@ Public Class FormGuide
         MaximizeBox = My.Settings(Me.Name & "_MaximizeBox")
         If MaximizeBox Then
             '　最大画面のサイズを求める。
-            Dim tmpbit As New Drawing.Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
+            Dim bmp As New Drawing.Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
             ' The bitmap serves only to read the primary screen size, which replaces the
             ' designer's 1280x800 cap so that maximizing fills the whole screen. It is then released.
-            Me.MaximumSize = tmpbit.Size
-            tmpbit.Dispose()
+            Me.MaximumSize = bmp.Size
+            bmp.Dispose()
         End If
         ' The stored size is set once the cap is raised, so it is clamped only by MinimumSize and
         ' by the screen.

@@ -35,34 +35,34 @@ Partial Public Class FormMain
     ''' when the form is constructed.
     ''' </summary>
     Private DayOfWeek As String = Now.ToString("ddd", CultureInfo.CreateSpecificCulture("en-US"))
-    Private BatPathName As String = FuncEnvironmentCharacterChangen(ModuleName & "  1/16", My.Settings("BatPathName"), "My.Settings('BatPathName')")
+    Private BatPathName As String = FuncEnvironmentCharacterChange(ModuleName & "  1/16", My.Settings("BatPathName"), "My.Settings('BatPathName')")
     Private BatFileName As String = ""
-    Private RobocopyLogPathName As String = FuncEnvironmentCharacterChangen(ModuleName & "  2/16", My.Settings("RobocopyLogPathName"), "My.Settings('RobocopyLogPathName')")
+    Private RobocopyLogPathName As String = FuncEnvironmentCharacterChange(ModuleName & "  2/16", My.Settings("RobocopyLogPathName"), "My.Settings('RobocopyLogPathName')")
     Private RobocopyLogFileName As String = "Robocopy.log"
     ''' <summary>
     ''' Field initializers run in declaration order, so the folder field must stay above any field
     ''' that joins it into a full path.
     ''' </summary>
     Private RobocopyLogPathFileName As String = RobocopyLogPathName & "\" & RobocopyLogFileName
-    Private SummaryPathName As String = FuncEnvironmentCharacterChangen(ModuleName & "  3/16", My.Settings("SummaryPathName"), "My.Settings('SummaryPathName')")
+    Private SummaryPathName As String = FuncEnvironmentCharacterChange(ModuleName & "  3/16", My.Settings("SummaryPathName"), "My.Settings('SummaryPathName')")
     Private SummaryFileName As String = "RobocopySummary.log"
     Private SummaryPathFileName As String = SummaryPathName & "\" & SummaryFileName
-    Private AsRcSummaryExePathName As String = FuncEnvironmentCharacterChangen(ModuleName & "  4/16", My.Settings("AsRcSummaryExePathName"), "My.Settings('AsRcSummaryExePathName')")
-    Private AsRcSummaryExeFileName As String = FuncEnvironmentCharacterChangen(ModuleName & "  5/16", My.Settings("AsRcSummaryExeFileName"), "My.Settings('AsRcSummaryExeFileName')")
+    Private AsRcSummaryExePathName As String = FuncEnvironmentCharacterChange(ModuleName & "  4/16", My.Settings("AsRcSummaryExePathName"), "My.Settings('AsRcSummaryExePathName')")
+    Private AsRcSummaryExeFileName As String = FuncEnvironmentCharacterChange(ModuleName & "  5/16", My.Settings("AsRcSummaryExeFileName"), "My.Settings('AsRcSummaryExeFileName')")
     Private AsRcSummaryExePathFileName As String = AsRcSummaryExePathName & "\" & AsRcSummaryExeFileName
-    Private LoggingPathName As String = FuncEnvironmentCharacterChangen(ModuleName & "  6/16", My.Settings("LoggingPathName"), "My.Settings('LoggingPathName')")
+    Private LoggingPathName As String = FuncEnvironmentCharacterChange(ModuleName & "  6/16", My.Settings("LoggingPathName"), "My.Settings('LoggingPathName')")
     ''' <summary>
     ''' The month is fixed once at form construction, so a session that runs past a month change
     ''' keeps writing to the earlier month's log.
     ''' </summary>
-    Private LoggingFileName As String = ProgramTitle & " " & CStr(Format(Now, "yyyy_MM")) & " " & ComputerName & " " & UserName & ".Log"
+    Private LoggingFileName As String = ProgramTitle & " " & Format(Now, "yyyy_MM") & " " & ComputerName & " " & UserName & ".Log"
     Private LoggingPathFileName As String = LoggingPathName & "\" & LoggingFileName
     ''' <summary>
     ''' This reads the same setting as the main log, so the backup sits beside it and differs only
     ''' by its ".LogBak" extension.
     ''' </summary>
-    Private LoggingBackupPathName As String = FuncEnvironmentCharacterChangen(ModuleName & "  7/16", My.Settings("LoggingPathName"), "My.Settings('LoggingPathName')")
-    Private LoggingBackupFileName As String = ProgramTitle & " " & CStr(Format(Now, "yyyy_MM")) & " " & ComputerName & " " & UserName & ".LogBak"
+    Private LoggingBackupPathName As String = FuncEnvironmentCharacterChange(ModuleName & "  7/16", My.Settings("LoggingPathName"), "My.Settings('LoggingPathName')")
+    Private LoggingBackupFileName As String = ProgramTitle & " " & Format(Now, "yyyy_MM") & " " & ComputerName & " " & UserName & ".LogBak"
     Private LoggingBackupPathFileName As String = LoggingBackupPathName & "\" & LoggingBackupFileName
     Private ValueSetFlagC As Boolean = False
     Private ValueSetFlagS As Boolean = False
@@ -76,7 +76,7 @@ Partial Public Class FormMain
     Private Const FormMainWidthMin As Integer = 772
     Private BatViewFlag As Boolean = False
     Private BatHeadSpace As String = Space(9)
-    Private ReDirectCommad As String = ""
+    Private ReDirectCommand As String = ""
     Private ExtraCommand As String = ""
 #End Region
 

@@ -19,7 +19,7 @@ Module FunctionEnvironmentCharacterChange                                       
     '           OriginalPathName  環境設定文字を含む名称
     '           ItemName          項目名
     '===============================================================================
-    Public Function FuncEnvironmentCharacterChangen(ByVal CallModule As String,                                         ' 呼び出し元モジュール名
+    Public Function FuncEnvironmentCharacterChange(ByVal CallModule As String,                                         ' 呼び出し元モジュール名
                                 OriginalPathName As String,                                                             ' 環境設定文字を含む名称
                                 ByVal ItemName As String                                                                ' 項目名
                                 ) As String
@@ -46,14 +46,14 @@ Module FunctionEnvironmentCharacterChange                                       
         Dim TempLogOutFlag As Boolean = LogOutFlag
 
         If OriginalPathName = "" Then
-            FuncEnvironmentCharacterChangen = ""
+            FuncEnvironmentCharacterChange = ""
             ' LABEL_EndProcess then returns WorkPathName, which still equals OriginalPathName, so
             ' the result is unchanged.
             GoTo LABEL_EndProcess
         End If
 
         If OriginalPathName.IndexOf("%") < 0 Then
-            FuncEnvironmentCharacterChangen = OriginalPathName
+            FuncEnvironmentCharacterChange = OriginalPathName
             GoTo LABEL_EndProcess
         End If
 
@@ -237,7 +237,7 @@ LABEL_Repetition:
         '   実行終了プロセス
         '===============================================================================
 LABEL_EndProcess:
-        FuncEnvironmentCharacterChangen = WorkPathName
+        FuncEnvironmentCharacterChange = WorkPathName
         LogOutFlag = TempLogOutFlag
 
 End Function

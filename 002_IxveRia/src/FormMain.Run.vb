@@ -12,17 +12,17 @@ Partial Public Class FormMain
     ''' history and last-run display.
     ''' </summary>
     Private Sub ButtonRun_Click(sender As Object, e As EventArgs) Handles ButtonRun.Click
-        Dim d As String = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
+        Dim CallModule As String = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
         Dim bRunFlag As Boolean
         Dim TotalCommandCount As Integer = 0
         Dim CommandCounter As Integer = 0
-        Dim SourceDrive As String = ""
-        Dim SourceFolder As String = ""
+        Dim CommandText As String = ""
+        Dim CommandName As String = ""
         Dim CommandOption As String = ""
         Dim Robocopy_Log_Start As Boolean = False
-        Dim ExcludeFolder As String = ""
-        Dim LogEndLine As String
-        Dim LogEndCounter As Integer
+        Dim EchoStartLine As String = ""
+        Dim EchoPadding As String
+        Dim EchoPaddingCounter As Integer
         Dim RobocopyLogCopyFileName As String
         Dim RobocopyLogCopyPathFileName As String
 
@@ -56,7 +56,7 @@ Partial Public Class FormMain
                 LabelAdjustmentDated.Enabled = False
                 ButtonRun.Text = "Run"
                 LabelCtrlView.Visible = True
-                FormMainLoad(d)
+                FormMainLoad(CallModule)
                 '
                 ButtonClose.Select()
                 Return
@@ -81,11 +81,11 @@ Partial Public Class FormMain
         '#############
         TotalCommandCount = 0
         CommandCounter = 0
-        SourceDrive = ""
-        SourceFolder = ""
+        CommandText = ""
+        CommandName = ""
         CommandOption = ""
         Robocopy_Log_Start = False
-        ExcludeFolder = ""
+        EchoStartLine = ""
         ' Eleven slots, 0 to 10. The Select Case in each loop ends the program past index 9, so
         ' only 0 to 9 are used.
         SourceArray = New Object(10) {}
@@ -182,8 +182,8 @@ Partial Public Class FormMain
             End If
         Next
 
-        LogEndLine = ""
-        LogEndCounter = 0
+        EchoPadding = ""
+        EchoPaddingCounter = 0
         DayOfWeek = Now().ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
 
         ' Robocopy_Log_Start was set False above, so these deletes are always written and the
@@ -199,9 +199,9 @@ Partial Public Class FormMain
 
         ' LastCopyTime comes from the previous run for this Bank. If it is empty, the titles omit
         ' it.
-        Dim _YSL As String = CType(My.Settings("LastCopyTime" & Bank), String)
-        If _YSL <> "" Then
-            _YSL = "  LastCopyTime " & _YSL
+        Dim TitleLastCopyTime As String = CType(My.Settings("LastCopyTime" & Bank), String)
+        If TitleLastCopyTime <> "" Then
+            TitleLastCopyTime = "  LastCopyTime " & TitleLastCopyTime
         End If
 
         '########################################
@@ -238,20 +238,20 @@ Partial Public Class FormMain
             If (bRunFlag = True) And CheckBoxNameArray(i).Checked = True And Directory.Exists(TextBoxSourceArray(i).Text) = True And Directory.Exists(TextBoxDestinationArray(i).Text) = True Then
                 sw.Write(BatHeadSpace & "@echo." & sw.NewLine)
                 CommandCounter += 1
-                SourceDrive = TextBoxCommandArray(i).Text
+                CommandText = TextBoxCommandArray(i).Text
                 ' Splits the command text at its first space: "robocopy /MIR /LOG+" gives
-                ' SourceFolder "robocopy" and CommandOption "/MIR /LOG+". The added space lets a
-                ' text with no space still yield its whole text as SourceFolder and no option.
-                SourceFolder = Microsoft.VisualBasic.Left(SourceDrive & " ", InStr((SourceDrive & " "), " ") - 1)
-                CommandOption = Mid(SourceDrive, InStr((SourceDrive & " "), " ") + 1)
+                ' CommandName "robocopy" and CommandOption "/MIR /LOG+". The added space lets a
+                ' text with no space still yield its whole text as CommandName and no option.
+                CommandName = Microsoft.VisualBasic.Left(CommandText & " ", InStr((CommandText & " "), " ") - 1)
+                CommandOption = Mid(CommandText, InStr((CommandText & " "), " ") + 1)
                 CommandType = ""
 
-                Select Case UCase(SourceFolder)
+                Select Case UCase(CommandName)
                     Case "ROBOCOPY", "XCOPY"
-                        Select Case UCase(SourceFolder)
+                        Select Case UCase(CommandName)
                             Case "ROBOCOPY"
                                 CommandType = "Robocopy "
-                                ReDirectCommad = ""
+                                ReDirectCommand = ""
 
                                 ' Only the last option word is tested. For /LOG or /LOG+ the log
                                 ' path is joined with a colon, so "/MIR /LOG+" becomes "/MIR
@@ -266,12 +266,12 @@ Partial Public Class FormMain
 
                                 ' Str gives the counter a leading space and Trim removes it from
                                 ' the total, so the title reads "FolderCopy  1/3".
-                                sw.Write(BatHeadSpace & "title ● FolderCopy " & Str(CommandCounter) & "/" & Trim(Str(TotalCommandCount)) & _YSL & TitleAutoClose & sw.NewLine)
+                                sw.Write(BatHeadSpace & "title ● FolderCopy " & Str(CommandCounter) & "/" & Trim(Str(TotalCommandCount)) & TitleLastCopyTime & TitleAutoClose & sw.NewLine)
 
-                                ExcludeFolder = "@echo ▼" & Str(CommandCounter) & " of" & Str(TotalCommandCount) & _
+                                EchoStartLine = "@echo ▼" & Str(CommandCounter) & " of" & Str(TotalCommandCount) & _
                                             "  " & CheckBoxNameArray(i).Text & _
                                             " Start " & _
-                                            SourceFolder
+                                            CommandName
                                 sw.Write(BatHeadSpace & "@echo TimeStamp " & Str(CommandCounter) & " of" & Str(TotalCommandCount) & _
                                          " Start %time%  " & CommandType & " " & CheckBoxNameArray(i).Text & _
                                          " >> " & RobocopyLogPathFileName & sw.NewLine)
@@ -279,34 +279,34 @@ Partial Public Class FormMain
                             Case "XCOPY"
                                 CommandType = "xCopy    "
                                 ' XCOPY gets no log option here, so its console output is appended
-                                ' to the same log with >>. For Robocopy, ReDirectCommad stays
+                                ' to the same log with >>. For Robocopy, ReDirectCommand stays
                                 ' empty and the log path goes through the option above.
-                                ReDirectCommad = " >> " & RobocopyLogPathFileName
-                                sw.Write(BatHeadSpace & "title ● FolderCopy " & Str(CommandCounter) & "/" & Trim(Str(TotalCommandCount)) & _YSL & TitleAutoClose & sw.NewLine)
+                                ReDirectCommand = " >> " & RobocopyLogPathFileName
+                                sw.Write(BatHeadSpace & "title ● FolderCopy " & Str(CommandCounter) & "/" & Trim(Str(TotalCommandCount)) & TitleLastCopyTime & TitleAutoClose & sw.NewLine)
 
-                                ExcludeFolder = "@echo ▼" & Str(CommandCounter) & " of" & Str(TotalCommandCount) & _
+                                EchoStartLine = "@echo ▼" & Str(CommandCounter) & " of" & Str(TotalCommandCount) & _
                                             "  " & CheckBoxNameArray(i).Text & _
                                             " Start " & _
-                                            SourceFolder
+                                            CommandName
 
                                 sw.Write(BatHeadSpace & "@echo TimeStamp " & Str(CommandCounter) & " of" & Str(TotalCommandCount) & _
                                          " Start %time%  " & CommandType & " " & CheckBoxNameArray(i).Text & _
                                          " >> " & RobocopyLogPathFileName & sw.NewLine)
                         End Select
 
-                        LogEndLine = ""
+                        EchoPadding = ""
                         ' Pads the next two echo lines so their paths start in the same column as
                         ' the source path. The pad is the header's byte count in code page 932
                         ' minus 5: echoing drops "@echo " (6) and one space goes before the
                         ' source. Bytes are counted because ▼ and Japanese names take two console
                         ' columns. Example: "@echo ▼ 1 of 2  Docs Start robocopy" is 36 bytes, so
                         ' 31 spaces.
-                        For LogEndCounter = 1 To System.Text.Encoding.GetEncoding(932).GetByteCount(ExcludeFolder) - 5
-                            LogEndLine = LogEndLine & " "
+                        For EchoPaddingCounter = 1 To System.Text.Encoding.GetEncoding(932).GetByteCount(EchoStartLine) - 5
+                            EchoPadding = EchoPadding & " "
                         Next
-                        sw.Write(BatHeadSpace & ExcludeFolder & " " & SourceArray(i) & vbCrLf & _
-                                 BatHeadSpace & "@echo " & LogEndLine & DestinationArray(i) & vbCrLf & _
-                                 BatHeadSpace & "@echo " & LogEndLine & CommandOption & sw.NewLine)
+                        sw.Write(BatHeadSpace & EchoStartLine & " " & SourceArray(i) & vbCrLf & _
+                                 BatHeadSpace & "@echo " & EchoPadding & DestinationArray(i) & vbCrLf & _
+                                 BatHeadSpace & "@echo " & EchoPadding & CommandOption & sw.NewLine)
 
                         '# XCOPY はタイトルとフォルダーパスを分離する。
                         If CommandType = "xCopy    " Then
@@ -328,7 +328,7 @@ Partial Public Class FormMain
                         sw.Write(BatHeadSpace & vbCrLf)
                         ' The copy command itself: tool, source, destination, options and, for
                         ' XCOPY, the redirect.
-                        sw.Write(SourceFolder & " " & SourceArray(i) & " " & DestinationArray(i) & " " & CommandOption & ReDirectCommad & sw.NewLine)
+                        sw.Write(CommandName & " " & SourceArray(i) & " " & DestinationArray(i) & " " & CommandOption & ReDirectCommand & sw.NewLine)
                         sw.Write(vbCrLf)
 
                         '# XCOPY はタイトルとフォルダーパスを分離する。
@@ -338,9 +338,9 @@ Partial Public Class FormMain
                         End If
 
                         sw.Write(BatHeadSpace & "@echo TimeStamp " & Str(CommandCounter) & " of" & Str(TotalCommandCount) & " End   %time% >> " & RobocopyLogPathFileName & sw.NewLine)
-                        sw.Write(BatHeadSpace & "@echo ▲" & Str(CommandCounter) & " of" & Str(TotalCommandCount) & "  " & CheckBoxNameArray(i).Text & " End " & SourceFolder & sw.NewLine)
+                        sw.Write(BatHeadSpace & "@echo ▲" & Str(CommandCounter) & " of" & Str(TotalCommandCount) & "  " & CheckBoxNameArray(i).Text & " End " & CommandName & sw.NewLine)
                     Case Else
-                        DialogMessage = "指定されたコマンド '" & SourceFolder & "には対応してません。"
+                        DialogMessage = "指定されたコマンド '" & CommandName & "には対応してません。"
                         DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)
                         End
                 End Select
@@ -405,7 +405,7 @@ Partial Public Class FormMain
             End If
 
             sw.Write(BatHeadSpace & "@echo." & sw.NewLine)
-            sw.Write(BatHeadSpace & "title 〇● FolderCopy Summary." & _YSL & TitleAutoClose & sw.NewLine)
+            sw.Write(BatHeadSpace & "title 〇● FolderCopy Summary." & TitleLastCopyTime & TitleAutoClose & sw.NewLine)
 
             ' Runs the summary program on this run's log to write SummaryPathFileName. The script
             ' types that file next, and the form reads it back after the script ends.
@@ -425,18 +425,18 @@ Partial Public Class FormMain
                                          & " " & _HMS _
                                          & ".log" & """" & sw.NewLine)
 
-            sw.Write(BatHeadSpace & "title 〇〇● FolderCopy Type" & _YSL & TitleAutoClose & sw.NewLine)
+            sw.Write(BatHeadSpace & "title 〇〇● FolderCopy Type" & TitleLastCopyTime & TitleAutoClose & sw.NewLine)
 
             sw.Write(BatHeadSpace & "type " & SummaryPathFileName & sw.NewLine)
         End If
 
         ' One value sets both the full-width number in the message and the timeout length.
-        Dim intSec As String = "3"
-        sw.Write(BatHeadSpace & "title ■■■■ FolderCopy Complete." & _YSL & TitleAutoClose & sw.NewLine)
+        Dim TimeoutSec As String = "3"
+        sw.Write(BatHeadSpace & "title ■■■■ FolderCopy Complete." & TitleLastCopyTime & TitleAutoClose & sw.NewLine)
         ' A missing folder above may have cleared AutoCloseFlag, which turns this into a pause.
         If AutoCloseFlag = True Then
-            sw.Write(BatHeadSpace & "@echo " & StrConv(intSec, VbStrConv.Wide) & "秒後にこの画面を閉じます。　お待ちください ..." & sw.NewLine)
-            sw.Write(BatHeadSpace & "timeout " & intSec & " > Nul" & sw.NewLine)
+            sw.Write(BatHeadSpace & "@echo " & StrConv(TimeoutSec, VbStrConv.Wide) & "秒後にこの画面を閉じます。　お待ちください ..." & sw.NewLine)
+            sw.Write(BatHeadSpace & "timeout " & TimeoutSec & " > Nul" & sw.NewLine)
         Else
             sw.Write(BatHeadSpace & "@echo この画面を閉じます。　何かキーを押してください。" & sw.NewLine)
             sw.Write(BatHeadSpace & "pause > nul" & sw.NewLine)
@@ -489,16 +489,16 @@ Partial Public Class FormMain
         Try
             System.IO.File.Copy(RobocopyLogPathFileName, RobocopyLogCopyPathFileName)
         Catch _Exception As Exception
-            LogErrorOut(d, d + " Line 532")
-            LogErrorOut(d, "")
-            LogErrorOut(d, "      RobocopyLogPathFileName = '" & RobocopyLogPathFileName & "'")
-            LogErrorOut(d, "  RobocopyLogCopyPathFileName = '" & RobocopyLogCopyPathFileName & "'")
-            LogErrorOut(d, "")
-            LogErrorOut(d, "          RobocopyLogPathName = '" & RobocopyLogPathName & "'")
-            LogErrorOut(d, "          RobocopyLogFileName = '" & RobocopyLogFileName & "'")
-            LogErrorOut(d, "      RobocopyLogCopyFileName = '" & RobocopyLogCopyFileName & "'")
-            LogErrorOut(d, "")
-            LogErrorOut(d, _Exception.Message)
+            LogErrorOut(CallModule, CallModule + " Line 532")
+            LogErrorOut(CallModule, "")
+            LogErrorOut(CallModule, "      RobocopyLogPathFileName = '" & RobocopyLogPathFileName & "'")
+            LogErrorOut(CallModule, "  RobocopyLogCopyPathFileName = '" & RobocopyLogCopyPathFileName & "'")
+            LogErrorOut(CallModule, "")
+            LogErrorOut(CallModule, "          RobocopyLogPathName = '" & RobocopyLogPathName & "'")
+            LogErrorOut(CallModule, "          RobocopyLogFileName = '" & RobocopyLogFileName & "'")
+            LogErrorOut(CallModule, "      RobocopyLogCopyFileName = '" & RobocopyLogCopyFileName & "'")
+            LogErrorOut(CallModule, "")
+            LogErrorOut(CallModule, _Exception.Message)
             End
         End Try
 
@@ -518,14 +518,14 @@ Partial Public Class FormMain
                 objStream = New System.IO.StreamWriter(LoggingBackupPathFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
                 objStream.Close()
             Catch _Exception As Exception
-                LogErrorOut(d, d + " Line 566")
-                LogErrorOut(d, "")
-                LogErrorOut(d, "     LoggingBackupPathFileName = '" & LoggingBackupPathFileName & "'")
-                LogErrorOut(d, "")
-                LogErrorOut(d, "               LoggingPathName = '" & LoggingPathName & "'")
-                LogErrorOut(d, "               LoggingFileName = '" & LoggingFileName & "'")
-                LogErrorOut(d, "")
-                LogErrorOut(d, _Exception.Message)
+                LogErrorOut(CallModule, CallModule + " Line 566")
+                LogErrorOut(CallModule, "")
+                LogErrorOut(CallModule, "     LoggingBackupPathFileName = '" & LoggingBackupPathFileName & "'")
+                LogErrorOut(CallModule, "")
+                LogErrorOut(CallModule, "               LoggingPathName = '" & LoggingPathName & "'")
+                LogErrorOut(CallModule, "               LoggingFileName = '" & LoggingFileName & "'")
+                LogErrorOut(CallModule, "")
+                LogErrorOut(CallModule, _Exception.Message)
                 End
             End Try
         End If
@@ -561,19 +561,19 @@ Partial Public Class FormMain
             objStreamWrite.Close()
             objStreamRead.Close()
         Catch _Exception As Exception
-            LogErrorOut(d, d + " Line 618")
-            LogErrorOut(d, "")
-            LogErrorOut(d, " LoggingBackupPathFileName= '" & LoggingBackupPathFileName & "'")
-            LogErrorOut(d, "      LoggingPathFileName = '" & LoggingPathFileName & "'")
-            LogErrorOut(d, "")
+            LogErrorOut(CallModule, CallModule + " Line 618")
+            LogErrorOut(CallModule, "")
+            LogErrorOut(CallModule, " LoggingBackupPathFileName= '" & LoggingBackupPathFileName & "'")
+            LogErrorOut(CallModule, "      LoggingPathFileName = '" & LoggingPathFileName & "'")
+            LogErrorOut(CallModule, "")
 
             For i = 0 To CheckBoxNameArray.Length - 1
-                LogErrorOut(d, "     TextBoxSourceArray( " & i.ToString & " ) = '" & TextBoxSourceArray(i).Text & "'")
-                LogErrorOut(d, "TextBoxDestinationArray( " & i.ToString & " ) = '" & TextBoxDestinationArray(i).Text & "'")
-                LogErrorOut(d, "")
+                LogErrorOut(CallModule, "     TextBoxSourceArray( " & i.ToString & " ) = '" & TextBoxSourceArray(i).Text & "'")
+                LogErrorOut(CallModule, "TextBoxDestinationArray( " & i.ToString & " ) = '" & TextBoxDestinationArray(i).Text & "'")
+                LogErrorOut(CallModule, "")
             Next
 
-            LogErrorOut(d, _Exception.Message)
+            LogErrorOut(CallModule, _Exception.Message)
             End
         End Try
 
@@ -618,24 +618,24 @@ Partial Public Class FormMain
         '
         ' 前回運転日付の表示
         '
-        Dim dY As String = Microsoft.VisualBasic.Left(CType(My.Settings("LastDateTime" & Bank), String), 10)
+        Dim Dated As String = Microsoft.VisualBasic.Left(CType(My.Settings("LastDateTime" & Bank), String), 10)
 
         ' AddDays(0) is today. The label shows "Today" or "Yesterday" plus the time, otherwise the
         ' full stored value.
-        If dY = Format(Now().AddDays(0), "yyyy/MM/dd") Then
+        If Dated = Format(Now().AddDays(0), "yyyy/MM/dd") Then
             LabelLastDateTime.Text = "     Today" + Microsoft.VisualBasic.Right(CType(My.Settings("LastDateTime" & Bank), String), 9)
-        ElseIf dY = Format(Now().AddDays(-1), "yyyy/MM/dd") Then
+        ElseIf Dated = Format(Now().AddDays(-1), "yyyy/MM/dd") Then
             LabelLastDateTime.Text = " Yesterday" + Microsoft.VisualBasic.Right(CType(My.Settings("LastDateTime" & Bank), String), 9)
         Else
             LabelLastDateTime.Text = CType(My.Settings("LastDateTime" & Bank), String)
         End If
-        ColorSetting(d)
+        ColorSetting(CallModule)
 
         Me.Refresh()
 
         Try
             Dim EnvSummaryPathFileName As String = ""
-            EnvSummaryPathFileName = FuncEnvironmentCharacterChangen(d + "  8/16", SummaryPathFileName, "SummaryPathFileName")
+            EnvSummaryPathFileName = FuncEnvironmentCharacterChange(CallModule + "  8/16", SummaryPathFileName, "SummaryPathFileName")
             Dim sLine As String
             Dim sr As StreamReader = New StreamReader(EnvSummaryPathFileName, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
@@ -652,11 +652,11 @@ Partial Public Class FormMain
             End While
             sr.Close()
         Catch _Exception As Exception
-            LogErrorOut(d, d + "  Line 682")
-            LogErrorOut(d, "")
-            LogErrorOut(d, "SummaryPathFileName = '" & SummaryPathFileName & "'")
-            LogErrorOut(d, "")
-            LogErrorOut(d, _Exception.Message)
+            LogErrorOut(CallModule, CallModule + "  Line 682")
+            LogErrorOut(CallModule, "")
+            LogErrorOut(CallModule, "SummaryPathFileName = '" & SummaryPathFileName & "'")
+            LogErrorOut(CallModule, "")
+            LogErrorOut(CallModule, _Exception.Message)
             End
         End Try
 

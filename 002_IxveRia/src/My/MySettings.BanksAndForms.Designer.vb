@@ -4,7 +4,7 @@ Option Explicit On
 Namespace My
 
     ''' <summary>
-    ''' The rest of the user settings and the shared instance that My.Settings returns: the rows' data keys that no other piece declares, every bank's name, drive, label, colours and last run, the forms' bounds, and the run options. With no bank named, the program starts on an empty list.
+    ''' The rest of the user settings and the shared instance that My.Settings returns: the rows' data keys that the other files do not declare, every bank's name, drive, label, colours and last run, the forms' bounds, and the run options. With no bank named, the program starts on an empty list.
     ''' </summary>
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase

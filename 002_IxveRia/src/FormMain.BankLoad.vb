@@ -152,16 +152,18 @@ Partial Public Class FormMain
 
 #Region "Check の動作で CheckBoxName_Click が走るように設定。"
     ' One shared handler per event serves all ten rows. Each is removed before it is added, so a
-    ' later load, or a Handles clause on row 0, leaves one copy of it.
+    ' later load, or a Handles clause on row 0, leaves one copy of it. The check box handler has
+    ' an extra optional parameter, so it is held as one EventHandler that both lines use.
+    Dim CheckBoxNameClick As EventHandler = AddressOf CheckBoxNameUpdate_Click
     For i = 0 To CheckBoxNameArray.Length - 1
-      RemoveHandler CheckBoxNameArray(i).Click, AddressOf CheckBoxNameUpdate_Click
+      RemoveHandler CheckBoxNameArray(i).Click, CheckBoxNameClick
       RemoveHandler TextBoxCommandArray(i).Click, AddressOf TextBoxCommandUpdate_Click
       RemoveHandler TextBoxSourceArray(i).Click, AddressOf TextBoxSourceUpdate_Click
       RemoveHandler TextBoxDestinationArray(i).Click, AddressOf TextBoxDestinationUpdate_Click
       RemoveHandler TextBoxCommandArray(i).Leave, AddressOf TextBoxCommandUpdate_Leave
       RemoveHandler TextBoxSourceArray(i).Leave, AddressOf TextBoxSourceUpdate_Leave
       RemoveHandler TextBoxDestinationArray(i).Leave, AddressOf TextBoxDestinationUpdate_Leave
-      AddHandler CheckBoxNameArray(i).Click, AddressOf CheckBoxNameUpdate_Click
+      AddHandler CheckBoxNameArray(i).Click, CheckBoxNameClick
       AddHandler TextBoxCommandArray(i).Click, AddressOf TextBoxCommandUpdate_Click
       AddHandler TextBoxSourceArray(i).Click, AddressOf TextBoxSourceUpdate_Click
       AddHandler TextBoxDestinationArray(i).Click, AddressOf TextBoxDestinationUpdate_Click
@@ -195,28 +197,28 @@ Partial Public Class FormMain
 #End Region 'CheckBoxNameFlagのセットのセット
 
 #Region "Yesterday & Today"
-    Dim TextBoxTemp, TextBoxSub, Environment2Name1, DayOfWeek As String
+    Dim TextBoxTemp, TextBoxPrefix, TextBoxSuffix, DayOfWeek As String
     TextBoxTemp = ""
-    TextBoxSub = ""
-    Environment2Name1 = ""
+    TextBoxPrefix = ""
+    TextBoxSuffix = ""
     DayOfWeek = ""
     Dim DateTimeToday As Date = Date.Today
-    Dim DateTimeStrage As Date
+    Dim DateTimeAdjusted As Date
     '/////////////////////////////////////////////////////////////////////////////////////////////////////////
     If Val(My.Settings("AdjustmentDated")) <> 0 Then
       Me.TextBoxAdjustmentDated.Text = My.Settings("AdjustmentDated")
-      DateTimeStrage = DateTimeToday.AddDays((Val(TextBoxAdjustmentDated.Text)))
+      DateTimeAdjusted = DateTimeToday.AddDays((Val(TextBoxAdjustmentDated.Text)))
       TextBoxAdjustmentDated.Enabled = True
       LabelAdjustmentDated.Enabled = True
     Else
-      DateTimeStrage = DateTimeToday
+      DateTimeAdjusted = DateTimeToday
       Me.TextBoxAdjustmentDated.Text = ""
       TextBoxAdjustmentDated.Enabled = False
       LabelAdjustmentDated.Enabled = False
     End If
     ' The token is the numeric weekday (Sunday = 0), an underscore and the en-US short name, for
     ' example "1_Mon". The fixed culture keeps the name the same whatever the user's language is.
-    DayOfWeek = Trim(Str(DateTimeStrage.DayOfWeek)) & "_" & DateTimeStrage.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US")) '(数値指定)_(文字列指定)
+    DayOfWeek = Trim(Str(DateTimeAdjusted.DayOfWeek)) & "_" & DateTimeAdjusted.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US")) '(数値指定)_(文字列指定)
     '/////////////////////////////////////////////////////////////////////////////////////////////////////////
 #End Region 'Yesterday & Today
 
@@ -228,7 +230,7 @@ Partial Public Class FormMain
       TextBoxCommandArray(i).Text = My.Settings("DataCommand" & Bank & Bangou)       '・・・・・　Change
       ' The "n/16" text tags each call, naming which of the sixteen settings this expansion
       ' belongs to.
-      TextBoxTemp = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & "  9/16", My.Settings("DataSource" & Bank & Bangou), "My.Settings('DataSource" & Bank & Bangou & "')")
+      TextBoxTemp = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & "  9/16", My.Settings("DataSource" & Bank & Bangou), "My.Settings('DataSource" & Bank & Bangou & "')")
       ' The placeholder is found in the raw setting, but the cut is made on the expanded text.
       ' Text before the first "#" and after the last "#" is kept, and everything between is
       ' replaced by the day token. For example, "D:\Bak\#N_DayOfWeek#\Data" becomes
@@ -237,17 +239,17 @@ Partial Public Class FormMain
       If InStr(My.Settings("DataSource" & Bank & Bangou), "#N_DayOfWeek") = False Then
         TextBoxSourceArray(i).Text = TextBoxTemp          '・・・・・・・・・・・・・・・・・・・・　Change
       Else
-        TextBoxSub = Strings.Left(TextBoxTemp, InStr(TextBoxTemp, "#") - 1)
-        Environment2Name1 = Strings.Right(TextBoxTemp, Len(TextBoxTemp) - InStrRev(TextBoxTemp, "#"))
-        TextBoxSourceArray(i).Text = TextBoxSub & DayOfWeek & Environment2Name1     '・・・・・・・・・・・・・・・・・・・・　Change
+        TextBoxPrefix = Strings.Left(TextBoxTemp, InStr(TextBoxTemp, "#") - 1)
+        TextBoxSuffix = Strings.Right(TextBoxTemp, Len(TextBoxTemp) - InStrRev(TextBoxTemp, "#"))
+        TextBoxSourceArray(i).Text = TextBoxPrefix & DayOfWeek & TextBoxSuffix     '・・・・・・・・・・・・・・・・・・・・　Change
       End If
-      TextBoxTemp = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & " 10/16", My.Settings("DataDestination" & Bank & Bangou), "My.Settings('DataDestination" & Bank & Bangou & "')")
+      TextBoxTemp = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & " 10/16", My.Settings("DataDestination" & Bank & Bangou), "My.Settings('DataDestination" & Bank & Bangou & "')")
       If InStr(My.Settings("DataDestination" & Bank & Bangou), "#N_DayOfWeek") = False Then
         TextBoxDestinationArray(i).Text = TextBoxTemp     '・・・・・・・・・・・・・・・・・・・・　Change
       Else
-        TextBoxSub = Strings.Left(TextBoxTemp, InStr(TextBoxTemp, "#") - 1)
-        Environment2Name1 = Strings.Right(TextBoxTemp, Len(TextBoxTemp) - InStrRev(TextBoxTemp, "#"))
-        TextBoxDestinationArray(i).Text = TextBoxSub & DayOfWeek & Environment2Name1    '・・・・・・・・・・・・・・・・・・・・　Change
+        TextBoxPrefix = Strings.Left(TextBoxTemp, InStr(TextBoxTemp, "#") - 1)
+        TextBoxSuffix = Strings.Right(TextBoxTemp, Len(TextBoxTemp) - InStrRev(TextBoxTemp, "#"))
+        TextBoxDestinationArray(i).Text = TextBoxPrefix & DayOfWeek & TextBoxSuffix    '・・・・・・・・・・・・・・・・・・・・　Change
       End If
     Next i
 #End Region 'LabelNoArrayのセット
@@ -338,7 +340,7 @@ Partial Public Class FormMain
 
 
     '/////////////////////////  BatPathName  /////////////////////////
-    BatPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & " 11/16", My.Settings("BatPathName"), "My.Settings('PatPathName')")
+    BatPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & " 11/16", My.Settings("BatPathName"), "My.Settings('PatPathName')")
     ' An empty setting falls back to a folder next to the executable, named after ExecuteBaseName
     ' with "_Bat".
     If BatPathName = "" Then
@@ -361,7 +363,7 @@ Partial Public Class FormMain
       End If
     End If
     '/////////////////////////  RobocopyLogPathName  /////////////////////////
-    RobocopyLogPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & " 12/16", My.Settings("RobocopyLogPathName"), "My.Settings('RobocopyLogPathName')")
+    RobocopyLogPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & " 12/16", My.Settings("RobocopyLogPathName"), "My.Settings('RobocopyLogPathName')")
     If RobocopyLogPathName = "" Then
       RobocopyLogPathName = ExecutePathName & "\" & ExecuteBaseName & "_RobocopyLog"
     End If
@@ -390,7 +392,7 @@ Partial Public Class FormMain
     End If
 
     '/////////////////////////  SummaryPathName  /////////////////////////
-    SummaryPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & " 13/16", My.Settings("SummaryPathName"), "My.Settings('SummaryPathName')")
+    SummaryPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & " 13/16", My.Settings("SummaryPathName"), "My.Settings('SummaryPathName')")
     If SummaryPathName = "" Then
       SummaryPathName = ExecutePathName & "\" & ExecuteBaseName & "_Summary"
     End If
@@ -416,12 +418,12 @@ Partial Public Class FormMain
     End If
 
     '/////////////////////////  AsRcSummaryExeName  /////////////////////////
-    AsRcSummaryExePathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & " 14/16", My.Settings("AsRcSummaryExePathName"), "My.Settings('AsRcSummaryExePathName')")
+    AsRcSummaryExePathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & " 14/16", My.Settings("AsRcSummaryExePathName"), "My.Settings('AsRcSummaryExePathName')")
     If AsRcSummaryExePathName = "" Then
       AsRcSummaryExePathName = ExecutePathName
     End If
 
-    AsRcSummaryExeFileName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & " 15/16", My.Settings("AsRcSummaryExeFileName"), "My.Settings('AsRcSummaryExeFileName')")
+    AsRcSummaryExeFileName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & " 15/16", My.Settings("AsRcSummaryExeFileName"), "My.Settings('AsRcSummaryExeFileName')")
     If AsRcSummaryExeFileName = "" Then
       AsRcSummaryExeFileName = "AsRcSummary.exe"
     End If
@@ -455,7 +457,7 @@ Partial Public Class FormMain
     End If
 
     '/////////////////////////  LoggingPathName  /////////////////////////
-    LoggingPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChangen(ThisSubName & " 16/16", My.Settings("LoggingPathName"), "My.Settings('LoggingPathName')")
+    LoggingPathName = FunctionEnvironmentCharacterChange.FuncEnvironmentCharacterChange(ThisSubName & " 16/16", My.Settings("LoggingPathName"), "My.Settings('LoggingPathName')")
     If LoggingPathName = "" Then
       LoggingPathName = ExecutePathName & "\" & ExecuteBaseName & "_Logging"
     End If

@@ -76,15 +76,15 @@ Partial Public Class FormMain
                 TextBoxBankName.Text = My.Settings("BankName" & Bank)
                 ColorSetting(CallModule)
                 My.Settings("BankNameLast") = My.Settings("BankName" & Bank)
-                Dim StrWork As String
+                Dim Dated As String
                 ' The first ten characters are compared as yyyy/MM/dd; a stored value in the form
                 ' yyyy/MM/dd HH:mm:ss keeps its last nine characters, the space and the time.
-                StrWork = Strings.Left(My.Settings("LastDateTime" & Bank), 10)
-                If (StrWork = Format(Now.AddDays(0), "yyyy/MM/dd")) Then
+                Dated = Strings.Left(My.Settings("LastDateTime" & Bank), 10)
+                If (Dated = Format(Now.AddDays(0), "yyyy/MM/dd")) Then
                     ' "     Today" and " Yesterday" are both ten characters, so the time lines up
                     ' with a full date shown in the same label.
                     LabelLastDateTime.Text = "     Today" & Strings.Right(My.Settings("LastDateTime" & Bank), 9)
-                ElseIf (StrWork = Format(Now.AddDays(-1), "yyyy/MM/dd")) Then
+                ElseIf (Dated = Format(Now.AddDays(-1), "yyyy/MM/dd")) Then
                     LabelLastDateTime.Text = " Yesterday" & Strings.Right(My.Settings("LastDateTime" & Bank), 9)
                 Else
                     LabelLastDateTime.Text = My.Settings("LastDateTime" & Bank)
