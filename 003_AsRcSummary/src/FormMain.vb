@@ -50,7 +50,6 @@ Public Class FormMain
         Dim ErrLine As String = ""
         Dim ErrCount As Integer = 0
 
-        Dim n As Integer = 0
         Dim m As Integer = 0
 
         Dim ReadOneline As Boolean = False
@@ -60,15 +59,15 @@ Public Class FormMain
         Dim YoubiStr As Date
         Dim DateStr As String = ""
 
-        Dim Col As Integer = 6
+        Dim ColCount As Integer = 6
         Dim ColWidth As Integer = 10
 
-        Dim ColType As Integer = 7
+        Dim ColStart As Integer = 7
 
         Dim s As String = ""
         Dim s1 As String = ""
         Dim s2 As String = ""
-        Dim s3 As String = ""
+        Dim DirectoryPath As String = ""
         Dim s4 As String = ""
 
         Dim OutputStr As String = ""
@@ -81,7 +80,7 @@ Public Class FormMain
         Dim FileData(1, 10) As String
         Dim FileDataInt As Integer = 0
         Dim SumData As String = ""
-        Dim ErrTotal As String = ""
+        Dim JobTableHeader As String = ""
 
         ThisSubName = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
 
@@ -91,13 +90,12 @@ Public Class FormMain
             FileData(0, i) = EmptyRow
             FileData(1, i) = EmptyRow
         Next
-        n = 0
         m = 0
         LogFileData(0) = " No.   Start        End          Time         Command   Name                     種類         合計 コピー済み スキップ    不一致      失敗    Extras" & vbCrLf &
                   "-----  -----------  -----------  -----------  --------  ---------------  ------------   ----------  --------  --------  --------  --------  --------"
         ' This is the header of the job table written near the end of the output. The rows built
         ' at the End stamp match its columns.
-        ErrTotal = " No.   Start        End          Time         Command   Name                     種類         合計 コピー済み スキップ    不一致      失敗    Extras" & vbCrLf &
+        JobTableHeader = " No.   Start        End          Time         Command   Name                     種類         合計 コピー済み スキップ    不一致      失敗    Extras" & vbCrLf &
                    "-----  -----------  -----------  -----------  --------  ---------------  ------------   ----------  --------  --------  --------  --------  --------"
 
         ' Both files use Shift_JIS. The output file is overwritten, not appended to.
@@ -108,7 +106,6 @@ Public Class FormMain
 
             InLineStr = sr.ReadLine
             OutputStr = InLineStr
-            n = n + 1
             ReadOneline = True
 
             ' Each Start stamp opens a new job number. The count is taken before Case 0 reads the
@@ -290,20 +287,20 @@ Public Class FormMain
                                     Else
                                         s1 = Strings.Right(OutputStr, Len(OutputStr) - InStrRev(OutputStr, vbTab))
                                     End If
-                                    ' s3 holds the last directory path, taken as the text after
+                                    ' DirectoryPath holds the last directory path, taken as the text after
                                     ' the first tab found from column 2. File rows below are
-                                    ' printed as s3 followed by the file name.
-                                    s3 = Strings.Right(InLineStr, Len(InLineStr) - InStr(2, InLineStr, vbTab))
-                                    OutputStr = "新しいディレクトリ  " & s3 & s1
-                                    OutputStr = "Dir       New             " & s3 & s1
+                                    ' printed as DirectoryPath followed by the file name.
+                                    DirectoryPath = Strings.Right(InLineStr, Len(InLineStr) - InStr(2, InLineStr, vbTab))
+                                    OutputStr = "新しいディレクトリ  " & DirectoryPath & s1
+                                    OutputStr = "Dir       New             " & DirectoryPath & s1
                                 Case "  新しいファイル" & vbTab & vbTab
                                     s1 = Strings.Right(OutputStr, Len(OutputStr) - InStrRev(OutputStr, vbTab))
-                                    OutputStr = "    新しいファイル  " & s3 & s1
-                                    OutputStr = "    File  New             " & s3 & s1
+                                    OutputStr = "    新しいファイル  " & DirectoryPath & s1
+                                    OutputStr = "    File  New             " & DirectoryPath & s1
                                 Case "        新しい"
                                     s1 = Strings.Right(OutputStr, Len(OutputStr) - InStrRev(OutputStr, vbTab))
-                                    OutputStr = "            新しい  " & s3 & s1
-                                    OutputStr = "    File      Update      " & s3 & s1
+                                    OutputStr = "            新しい  " & DirectoryPath & s1
+                                    OutputStr = "    File      Update      " & DirectoryPath & s1
                                 Case ""
                                     ReadOneline = False
                                 Case Else
@@ -332,11 +329,11 @@ Public Class FormMain
                                     ' Keeping the first 11 characters and the last 60 drops the
                                     ' padding between the label and the six 10-character count
                                     ' cells, so the cells start at column 12, the value of
-                                    ' ColType.
+                                    ' ColStart.
                                     OutputStr = Strings.Left(OutputStr, 11) & Strings.Right(OutputStr, 60)
-                                    ColType = 12
-                                    For i = 1 To Col
-                                        s1 = Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth)
+                                    ColStart = 12
+                                    For i = 1 To ColCount
+                                        s1 = Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth)
                                         ' The position of the last space shows how many digits the
                                         ' 10-wide cell holds. At 7 to 9 there are three or fewer
                                         ' digits, and a lone 0 becomes "-". At 4 to 6 one comma is
@@ -355,7 +352,7 @@ Public Class FormMain
                                                 s1 = Strings.Right(Strings.Left(s1, 4) & "," & Mid(s1, 5, 3) & "," & Strings.Right(s1, 3), 10)
                                         End Select
 
-                                        Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth) = s1
+                                        Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth) = s1
                                     Next
                                     FileData(0, FileDataInt) = OutputStr
                                 Case "     ファイル"
@@ -364,9 +361,9 @@ Public Class FormMain
                                     ' 13 + 60 characters remain, so the count cells start at
                                     ' column 14.
                                     OutputStr = Strings.Left(OutputStr, 13) & Strings.Right(OutputStr, 60)
-                                    ColType = 14
-                                    For i = 1 To Col
-                                        s1 = Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth)
+                                    ColStart = 14
+                                    For i = 1 To ColCount
+                                        s1 = Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth)
                                         Select Case InStrRev(s1, " ")
                                             Case 7, 8, 9
                                                 If Trim(s1) = "0" Then
@@ -378,7 +375,7 @@ Public Class FormMain
                                                 s1 = Strings.Right(Strings.Left(s1, 4) & "," & Mid(s1, 5, 3) & "," & Strings.Right(s1, 3), 10)
                                         End Select
 
-                                        Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth) = s1
+                                        Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth) = s1
                                     Next
                                     FileData(1, FileDataInt) = OutputStr
                                 Case "      バイト"
@@ -388,13 +385,13 @@ Public Class FormMain
                                     ' 15. Here only zero cells are changed, to "-", and no commas
                                     ' are added.
                                     OutputStr = Strings.Left(OutputStr, 15) & " " & Strings.Right(OutputStr, 58)
-                                    ColType = 15
-                                    For i = 1 To Col
-                                        s1 = Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth)
+                                    ColStart = 15
+                                    For i = 1 To ColCount
+                                        s1 = Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth)
                                         If Trim(s1) = "0" Then
                                             Mid(s1, 10, 1) = "-"
                                         End If
-                                        Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth) = s1
+                                        Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth) = s1
                                     Next
 
                                 Case "       時刻"
@@ -402,9 +399,9 @@ Public Class FormMain
                                     Mid(OutputStr, 11, 3) = Mid(OutputStr, 12, 2) & " "
                                     OutputStr = Strings.Left(OutputStr, 17) & " " & Strings.Right(OutputStr, 57)
                                     Mid(OutputStr, InStr(OutputStr, "時刻"), 2) = "時間"
-                                    ColType = 16
-                                    For i = 1 To Col
-                                        s1 = Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth)
+                                    ColStart = 16
+                                    For i = 1 To ColCount
+                                        s1 = Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth)
                                         ' Leading spaces, zeros and colons are blanked up to the
                                         ' first other character, so "   0:01:05" becomes "
                                         ' 1:05". An all-zero time ends up blank and gets "-" at
@@ -421,7 +418,7 @@ Public Class FormMain
                                             Mid(s1, 10, 1) = "-"
                                         End If
 
-                                        Mid(OutputStr, ColType + (i - 1) * ColWidth, ColWidth) = s1
+                                        Mid(OutputStr, ColStart + (i - 1) * ColWidth, ColWidth) = s1
                                     Next
 
                                 Case "       速度"
@@ -524,10 +521,10 @@ Public Class FormMain
                 m = 0
             End If
 
-            ' Lines with ":" at column 24 but not at column 21 also set s3, so later file rows
+            ' Lines with ":" at column 24 but not at column 21 also set DirectoryPath, so later file rows
             ' take that path.
             If Mid(InLineStr, 21, 1) <> ":" And Mid(InLineStr, 24, 1) = ":" Then
-                s3 = Strings.Right(InLineStr, Len(InLineStr) - InStr(2, InLineStr, vbTab))
+                DirectoryPath = Strings.Right(InLineStr, Len(InLineStr) - InStr(2, InLineStr, vbTab))
             End If
             OutputStrBef = InLineStr
 
@@ -542,7 +539,7 @@ Public Class FormMain
         End If
         ' The job table and the error list come after all per-job output. The header is written
         ' even when no Start stamp was seen.
-        sw.WriteLine(ErrTotal)
+        sw.WriteLine(JobTableHeader)
         If FileDataInt <> 0 Then
             sw.WriteLine(SumData & "-----  -----------  -----------  -----------  --------  ---------------  ------------   ----------  --------  --------  --------  --------  --------" & vbCrLf & LogFileData(0))
             sw.WriteLine("")

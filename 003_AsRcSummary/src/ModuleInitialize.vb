@@ -15,10 +15,7 @@ Module ModuleInitialize
     Public DialogTitle As String = ""
     Public DialogTitlePrefix As String = ""
     Public DialogMessage As String = ""
-    ''' <summary>
-    ''' Nothing assigned to an Integer gives 0.
-    ''' </summary>
-    Public DialogAnswer As Integer = Nothing
+    Public DialogAnswer As Integer = 0
     Public DebugModeFlag As Boolean = False
 
     Public ExecutePathFileName As String = ""
