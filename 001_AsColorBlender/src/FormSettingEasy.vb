@@ -225,7 +225,7 @@ Public Class FormSetting
     End Sub
 
 
-    Private Sub FormMain_ResizeEnd(sender As Object, e As EventArgs) Handles MyBase.ResizeEnd
+    Private Sub FormSetting_ResizeEnd(sender As Object, e As EventArgs) Handles MyBase.ResizeEnd
         Dim ThisMethodName = MethodBase.GetCurrentMethod().Name
         Dim FromMethodName = ThisFormName + "." + ThisMethodName
 
@@ -282,7 +282,7 @@ Public Class FormSetting
 
     End Sub
 
-    Private Sub ButtonConfigFilePath_Click(sender As Object, e As EventArgs) Handles ButtonUserConfigFilePath.Click
+    Private Sub ButtonUserConfigFilePath_Click(sender As Object, e As EventArgs) Handles ButtonUserConfigFilePath.Click
 
         Dim ThisMethodName = MethodBase.GetCurrentMethod().Name
         Dim FromMethodName = ThisFormName + "." + ThisMethodName
