@@ -67,7 +67,7 @@ Public Class FormGuide
         End
     End Sub
 
-    Private Sub FormMain_ResizeEnd(sender As Object, e As EventArgs) Handles MyBase.ResizeEnd
+    Private Sub FormGuide_ResizeEnd(sender As Object, e As EventArgs) Handles MyBase.ResizeEnd
         Dim ThisMethodName As String = ThisFormName & "." & System.Reflection.MethodBase.GetCurrentMethod().Name
         '
         If Me.WindowState = FormWindowState.Normal Then
@@ -102,7 +102,7 @@ Public Class FormGuide
         ButtonReturn.Select()
     End Sub
 
-    Private Sub ButtonFileCopy_Click(sender As Object, e As EventArgs) Handles ButtonExecution.Click
+    Private Sub ButtonExecution_Click(sender As Object, e As EventArgs) Handles ButtonExecution.Click
         ' ファイルコピー実行　ボタン操作
         System.Diagnostics.Process.Start(ExecutePathName & "\" & ExecuteFileName)
         ButtonReturn.Select()

@@ -21,14 +21,13 @@ Module ModuleLogErrorOut
         '   エラーログ 初回
         '--------------------------------------------------
         If LogErrorOutFileName = "" Then
-            LogErrorOutPathName = LogErrorOutPathName
             ' ThisMethod here is always "LogErrorOut". The name is fixed by the first call, so one
             ' run writes to one file.
             LogErrorOutFileName = DialogTitlePrefix & ProgramTitle & " " & ThisMethod & " " & ComputerName & " " & UserName & " " & Format(Now(), "yyyy_MM_dd") & " " & DayOfWeek & " " & Format(Now(), "HH_mm_ss") & ".txt"
         End If
 
         Try
-            Dim HI As New StreamWriter(LogErrorOutPathName & "\" & LogErrorOutFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
+            Dim sw As New StreamWriter(LogErrorOutPathName & "\" & LogErrorOutFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
             '--------------------------------------------------
             '   初回ヘルダー書き込み
@@ -36,19 +35,19 @@ Module ModuleLogErrorOut
             If HeaderOutFlag = False Then
                 ' The DialogTitle header is written only once per run, ahead of the first entry.
                 HeaderOutFlag = True
-                HI.Write(DialogTitle & vbCrLf)
-                HI.Write(vbCrLf)
+                sw.Write(DialogTitle & vbCrLf)
+                sw.Write(vbCrLf)
             End If
 
             '--------------------------------------------------
             '   log 書き込み　------ で始まるときは無加工で書き込み
             '--------------------------------------------------
             If Left(LogErrorOutData, 6) = "------" Then
-                HI.Write(LogErrorOutData & vbCrLf)
+                sw.Write(LogErrorOutData & vbCrLf)
             Else
-                HI.Write(Format(Now(), "yyyy/MM/dd") & "  " & (DateTime.Now.ToString("HH:mm:ss.fff")) & "  " & LogErrorOutData & vbCrLf)
+                sw.Write(Format(Now(), "yyyy/MM/dd") & "  " & (DateTime.Now.ToString("HH:mm:ss.fff")) & "  " & LogErrorOutData & vbCrLf)
             End If
-            HI.Close()
+            sw.Close()
             '--------------------------------------------------
             '   エラー処理
             '--------------------------------------------------

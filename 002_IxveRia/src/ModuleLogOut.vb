@@ -26,9 +26,9 @@ Module ModuleLogOut
             ' Opened in append mode and closed on every call, so each entry is on disk even if the
             ' process later ends with End. There is no Try here, so a write error reaches the
             ' caller.
-            Dim HI As New StreamWriter(LogOutPathName & "\" & LogOutFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
-            HI.Write(Format(Now(), "yyyy/MM/dd") & "  " & DayOfWeek & "  " & (DateTime.Now.ToString("HH:mm:ss.fff")) & "  " & LogData & vbCrLf)
-            HI.Close()
+            Dim sw As New StreamWriter(LogOutPathName & "\" & LogOutFileName, True, System.Text.Encoding.GetEncoding("Shift_JIS"))
+            sw.Write(Format(Now(), "yyyy/MM/dd") & "  " & DayOfWeek & "  " & (DateTime.Now.ToString("HH:mm:ss.fff")) & "  " & LogData & vbCrLf)
+            sw.Close()
         End If
     End Sub
 End Module
