@@ -140,16 +140,16 @@ Partial Public Class FormMain
                 ColorNameZ = "Blue"
         End Select
 
-        Dim IndexY As Integer = 0
-        For IndexY = 0 To 15
+        Dim IndexX As Integer = 0
+        For IndexX = 0 To 15
             ' Headers take the X channel's color only while enabled. Disabled ones, whose
             ' values are past 255, get the default control color.
-            If ButtonArrayX(IndexY).Enabled Then
-                ButtonArrayX(IndexY).ForeColor = Color.White
-                ButtonArrayX(IndexY).BackColor = Color.Red
+            If ButtonArrayX(IndexX).Enabled Then
+                ButtonArrayX(IndexX).ForeColor = Color.White
+                ButtonArrayX(IndexX).BackColor = Color.Red
             Else
-                ButtonArrayX(IndexY).ForeColor = Color.Black
-                ButtonArrayX(IndexY).BackColor = Color.FromKnownColor(KnownColor.Control)
+                ButtonArrayX(IndexX).ForeColor = Color.Black
+                ButtonArrayX(IndexX).BackColor = Color.FromKnownColor(KnownColor.Control)
             End If
         Next
 
@@ -188,14 +188,14 @@ Partial Public Class FormMain
                 ColorNameZ = "Red"
         End Select
 
-        Dim IndexY As Integer = 0
-        For IndexY = 0 To 15
-            If ButtonArrayX(IndexY).Enabled Then
-                ButtonArrayX(IndexY).ForeColor = Color.White
-                ButtonArrayX(IndexY).BackColor = Color.Blue
+        Dim IndexX As Integer = 0
+        For IndexX = 0 To 15
+            If ButtonArrayX(IndexX).Enabled Then
+                ButtonArrayX(IndexX).ForeColor = Color.White
+                ButtonArrayX(IndexX).BackColor = Color.Blue
             Else
-                ButtonArrayX(IndexY).ForeColor = Color.Black
-                ButtonArrayX(IndexY).BackColor = Color.FromKnownColor(KnownColor.Control)
+                ButtonArrayX(IndexX).ForeColor = Color.Black
+                ButtonArrayX(IndexX).BackColor = Color.FromKnownColor(KnownColor.Control)
             End If
         Next
 
@@ -229,14 +229,14 @@ Partial Public Class FormMain
             Case "Green"
         End Select
 
-        Dim IndexY As Integer = 0
-        For IndexY = 0 To 15
-            If ButtonArrayX(IndexY).Enabled Then
-                ButtonArrayX(IndexY).ForeColor = Color.Black
-                ButtonArrayX(IndexY).BackColor = Color.Lime
+        Dim IndexX As Integer = 0
+        For IndexX = 0 To 15
+            If ButtonArrayX(IndexX).Enabled Then
+                ButtonArrayX(IndexX).ForeColor = Color.Black
+                ButtonArrayX(IndexX).BackColor = Color.Lime
             Else
-                ButtonArrayX(IndexY).ForeColor = Color.Black
-                ButtonArrayX(IndexY).BackColor = Color.FromKnownColor(KnownColor.Control)
+                ButtonArrayX(IndexX).ForeColor = Color.Black
+                ButtonArrayX(IndexX).BackColor = Color.FromKnownColor(KnownColor.Control)
             End If
         Next
 
